@@ -121,6 +121,8 @@ Partial Public Class Form1
         Else
             RTF2.Text = RTF2.Text & "poporade: ne" & Chr(13) & Chr(13) & RTFJ.Lines(99)
         End If
+        ' Mono's RichTextBox breaks lines only at a line feed, so each Chr(13) becomes CR LF.
+        RTF2.Text = Replace(RTF2.Text, Chr(13), vbCrLf)
         File1.FileName = "pismenkaconfig_" & Label1.Text
         If File1.ShowDialog() = DialogResult.OK Then
             ' SaveFile with only a path writes rich text format. If the dialog is cancelled,

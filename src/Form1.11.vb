@@ -7,8 +7,7 @@ Partial Public Class Form1
 
     'Import nastavení
     Private Sub ImportovatNastaveníToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ImportovatNastaveníToolStripMenuItem.Click
-        Open1.ShowDialog()
-        If Open1.FileName = "" Then
+        If Open1.ShowDialog() <> DialogResult.OK Then
         Else
             ' From here on, any runtime error jumps to yy: a load failure, a file with fewer than
             ' 25 lines (Lines index out of range) or a non-numeric volume in CInt below. Each
@@ -185,7 +184,7 @@ Partial Public Class Form1
 yy:             RTF3.Text = ""
                 MsgBox("Soubor, který jste zvolili, není konfiguračním souborem Písmenek nebo byl vytvořen starší verzí této aplikace." & Chr(13) & "Pro správnou funkčnost importu nastavení musí konfigurační všechny tyto podmínky.", MsgBoxStyle.Critical)
             End If
-' Every path that got past the file-name check ends here, so RTF3 never keeps the imported file's
+' Every path that got past the dialog check ends here, so RTF3 never keeps the imported file's
 ' content after the import.
 No:         RTF3.Text = ""
         End If

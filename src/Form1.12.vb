@@ -42,7 +42,7 @@ Partial Public Class Form1
     ''' "ano". A missing key falls back to "ano", so a test that was never set up is refused with a
     ''' message instead of opening.
     ''' </summary>
-    Private Sub SpustitTestToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SpustitTestToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpustitTestToolStripMenuItem1.Click
         '--- Test 1
         If ComboBox2.Text = "Test 1" Then
             '---
@@ -108,7 +108,7 @@ Partial Public Class Form1
     ''' Opens the setup form for the ComboBox2 tests. That setup is what writes the "test-sN-Q" key
     ''' checked before a start.
     ''' </summary>
-    Private Sub KonfigurovatTestToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub KonfigurovatTestToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KonfigurovatTestToolStripMenuItem1.Click
         '---
         Form43.Show()
     End Sub
@@ -123,7 +123,7 @@ Partial Public Class Form1
     ''' opens Form48. Because the key sets differ, setting up one list never makes a test in the
     ''' other list runnable.
     ''' </summary>
-    Private Sub SpustitTestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SpustitTestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpustitTestToolStripMenuItem.Click
         '--- Test 1
         If ComboBox1.Text = "Test 1" Then
             '---
@@ -187,7 +187,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Opens the setup form for the ComboBox1 tests, which write the "test-pN-Q" keys.
     ''' </summary>
-    Private Sub KonfigurovatTestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub KonfigurovatTestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KonfigurovatTestToolStripMenuItem.Click
         '---
         Form47.Show()
     End Sub
@@ -214,10 +214,7 @@ Partial Public Class Form1
         Popis.Text = "Otevře prohlížeč s homepage Písmenek"
     End Sub
 
-    ''' <summary>
-    ''' This handler has no Handles clause, so it runs only if it is attached elsewhere.
-    ''' </summary>
-    Private Sub NavštívitFórumToolStripMenuItem_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub NavštívitFórumToolStripMenuItem_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NavštívitFórumToolStripMenuItem.MouseMove
         '---
         'ToolStripStatusLabel
         Popis.Text = "Otevře prohlížeč s fórem Písmenek"

@@ -42,14 +42,12 @@ Partial Public Class Form1
     ''' Runs when the main window closes. It shuts every helper window and then, if saving is
     ''' enabled, writes the user's view, playback and test settings.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Each helper window is closed here so that none stays open after the main window has
         ' gone.
         Form10.Close()
         Form11.Close()
         Form12.Close()
-        Form13.Close()
-        Form14.Close()
         Form15.Close()
         Form16.Close()
         Form17.Close()
@@ -61,7 +59,6 @@ Partial Public Class Form1
         Form47.Close()
         Form51.Close()
         Form4.Close()
-        Form5.Close()
         Form6.Close()
         Form7.Close()
         Form8.Close()
@@ -127,18 +124,64 @@ Partial Public Class Form1
     Private Sub Form1_GiveFeedback(ByVal sender As Object, ByVal e As System.Windows.Forms.GiveFeedbackEventArgs)
     End Sub
     ''' <summary>
-    ''' Loads the avatar and sets the background media to repeat.
+    ''' Loads the avatar, sets the background media to repeat, and restores the account's view,
+    ''' scores, music and skin.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PictureBox1.ImageLocation = GetSetting(Application.ProductName, Label1.Text, "avatar", "")
         ' A play count this large makes the background media repeat for far longer than any
         ' session.
         WMP1.settings.playCount = 999999999
+        ' The rest reads back what FormClosing saves. Each View item's handler flips the state it
+        ' finds, so the item is first set to the opposite of the saved value.
+        MenuNastroj.Checked = GetSetting(Application.ProductName, Label1.Text, "nastroj", "ano") <> "ano"
+        MenuNastroj_Click(Nothing, Nothing)
+        MenuStav.Checked = GetSetting(Application.ProductName, Label1.Text, "stav", "ano") <> "ano"
+        MenuStav_Click(Nothing, Nothing)
+        MenuPopis.Checked = GetSetting(Application.ProductName, Label1.Text, "popis", "ano") <> "ano"
+        MenuPopis_Click(Nothing, Nothing)
+        TextBox1.Text = GetSetting(Application.ProductName, Label1.Text, "test1a", TextBox1.Text)
+        TextBox2.Text = GetSetting(Application.ProductName, Label1.Text, "test1b", TextBox2.Text)
+        TextBox4.Text = GetSetting(Application.ProductName, Label1.Text, "test2a", TextBox4.Text)
+        TextBox3.Text = GetSetting(Application.ProductName, Label1.Text, "test2b", TextBox3.Text)
+        TextBox6.Text = GetSetting(Application.ProductName, Label1.Text, "test3a", TextBox6.Text)
+        TextBox5.Text = GetSetting(Application.ProductName, Label1.Text, "test3b", TextBox5.Text)
+        TextBox8.Text = GetSetting(Application.ProductName, Label1.Text, "test4a", TextBox8.Text)
+        TextBox7.Text = GetSetting(Application.ProductName, Label1.Text, "test4b", TextBox7.Text)
+        TextBox20.Text = GetSetting(Application.ProductName, Label1.Text, "test5a", TextBox20.Text)
+        TextBox19.Text = GetSetting(Application.ProductName, Label1.Text, "test5b", TextBox19.Text)
+        TextBox18.Text = GetSetting(Application.ProductName, Label1.Text, "test6a", TextBox18.Text)
+        TextBox17.Text = GetSetting(Application.ProductName, Label1.Text, "test6b", TextBox17.Text)
+        TextBox16.Text = GetSetting(Application.ProductName, Label1.Text, "test7a", TextBox16.Text)
+        TextBox15.Text = GetSetting(Application.ProductName, Label1.Text, "test7b", TextBox15.Text)
+        TextBox14.Text = GetSetting(Application.ProductName, Label1.Text, "test8a", TextBox14.Text)
+        TextBox13.Text = GetSetting(Application.ProductName, Label1.Text, "test8b", TextBox13.Text)
+        ' Setting the text selects the matching item, whose handler shows that test's scores.
+        ComboBox2.Text = GetSetting(Application.ProductName, Label1.Text, "test-s", ComboBox2.Text)
+        ComboBox1.Text = GetSetting(Application.ProductName, Label1.Text, "test-p", ComboBox1.Text)
+        ' Music starts as the Hudba menu starts it, at the volume and position the settings keep.
+        WMP1.settings.volume = CInt(GetSetting(Application.ProductName, Label1.Text, "hlasitost", "50"))
+        If GetSetting(Application.ProductName, Label1.Text, "prehravani", "ne") = "ano" Then
+            MenuNastav.Checked = False
+            MenuNastav_Click(Nothing, Nothing)
+            If GetSetting(Application.ProductName, Label1.Text, "pozice", "ne") = "ano" Then WMP1.Ctlcontrols.currentPosition = CDbl(GetSetting(Application.ProductName, Label1.Text, "cislopozice", "0"))
+        Else
+            MenuNeprehravat_Click(Nothing, Nothing)
+        End If
+        ' The chosen skin's colour table goes into RTF4, where the other forms read it. The classic
+        ' skin keeps the designer colours; a built-in one is StartupPath\skin_<colour>.psk (e.g.
+        ' "Modrý" is skin_modry.psk). A missing or unreadable file leaves RTF4 empty.
+        On Error Resume Next
+        If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") <> "preddef" Then
+            RTF4.LoadFile(GetSetting(Application.ProductName, Label1.Text, "skin_soubor", ""))
+        ElseIf GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") <> "Klasický (výchozí)" Then
+            RTF4.LoadFile(Application.StartupPath & "\skin_" & LCase(GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "")).Replace("ý", "y").Replace("č", "c").Replace("ž", "z") & ".psk")
+        End If
     End Sub
     ''' <summary>
     ''' Updates the status bar clock and date, and refreshes the avatar, on every tick.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         ' The named formats "Short Time" and "Long Date" follow the current culture, so the text
         ' changes with regional settings.
         StatusLabel1.Text = Format(Now, "Short Time")
@@ -156,7 +199,7 @@ Partial Public Class Form1
     ''' the classic skin it also recolours the whole grid of level panels. MouseMove fires
     ''' repeatedly while the pointer moves, so all of this repeats on each move.
     ''' </summary>
-    Private Sub Panel12_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Panel12_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel12.MouseMove
         Label38.Text = "Písmena - jednoduchá konfigurace"
         RichTextBox1.Text = "Databáze obsahuje pouze malá písmena bez háčků a čárek. Vhodné jen pro absolutní začátečníky."
         ' Recolouring happens only when the skin mode is "preddef" and the chosen skin is the
@@ -208,7 +251,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same scheme as Panel12_MouseMove. Here Panel11 with TextBox17 and TextBox18 is highlighted.
     ''' </summary>
-    Private Sub Panel11_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Panel11_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel11.MouseMove
         Label38.Text = "Písmena - středně těžká konfigurace"
         RichTextBox1.Text = "Test obsahuje jen malá písmena, ale objevují se i čárky a háčky. Všední trénink středně pokročilého uživatele."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
@@ -254,7 +297,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same scheme, highlighting Panel10 with TextBox15 and TextBox16.
     ''' </summary>
-    Private Sub Panel10_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Panel10_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel10.MouseMove
         Label38.Text = "Písmena - těžká konfigurace"
         RichTextBox1.Text = "Velkou část databáze testu tvoří velká písmena a písmena s diakritikou. Vhodné jen pro pokročilé uživatele."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
@@ -296,7 +339,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same scheme, highlighting Panel8 with TextBox11 and TextBox12.
     ''' </summary>
-    Private Sub Panel8_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Panel8_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel8.MouseMove
         Label38.Text = "Písmena - uživatelsky definovaná konfigurace"
         RichTextBox1.Text = "Plně konfigurovatelný test. Lze měnit jeho databázi písmen, stejně tak jako časový limit."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
@@ -338,7 +381,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same scheme, highlighting Panel9 with TextBox13 and TextBox14.
     ''' </summary>
-    Private Sub Panel9_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Panel9_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel9.MouseMove
         Label38.Text = "Písmena - konfigurace původních Písmenek"
         RichTextBox1.Text = "Test naprosto identický s testem písmen v původním programu Písmenka, ze kterého Písmenka Pro vycházejí. Jeho databáze obsahuje písmena ze všech konfigurací."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
@@ -381,7 +424,7 @@ Partial Public Class Form1
     ''' Word-level version of the hover scheme. The hovered word panel uses Bisque instead of
     ''' LightBlue, and its siblings return to PeachPuff.
     ''' </summary>
-    Private Sub Panel3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Panel3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel3.MouseMove
         Label38.Text = "Slova - jednoduchá konfigurace"
         RichTextBox1.Text = "Slova v databázi testu jsou kratší a neobsahují diakritiku. Nevhodné pro uživatele obeznámenější s psaním na klávesnici."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
@@ -425,7 +468,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same scheme as Panel3_MouseMove, highlighting Panel4 with TextBox3 and TextBox4.
     ''' </summary>
-    Private Sub Panel4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Panel4_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel4.MouseMove
         Label38.Text = "Slova - středně těžká konfigurace"
         RichTextBox1.Text = "Tento test pro středně pokročilé uživatele již obsahuje diakritiku, ale nikoliv ještě delší slova."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then

@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' Button13 share an identical body, so any change to the text or colours must be made in all
     ''' four. The same holds for the hard option's six handlers.
     ''' </summary>
-    Private Sub Label35_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label35_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label35.MouseMove
         ' The caption reads "letters - simple configuration".
         Label38.Text = "Písmena - jednoduchá konfigurace"
         ' The description says the test holds only lowercase letters with no diacritics and suits
@@ -63,7 +63,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' TextBox20 is part of the easy option, so it shows the same caption and highlight as Label35.
     ''' </summary>
-    Private Sub TextBox20_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox20_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox20.MouseMove
         Label38.Text = "Písmena - jednoduchá konfigurace"
         RichTextBox1.Text = "Databáze obsahuje pouze malá písmena bez háčků a čárek. Vhodné jen pro absolutní začátečníky."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
@@ -100,14 +100,14 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub TextBox20_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox20_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox20.TextChanged
 
     End Sub
 
     ''' <summary>
     ''' TextBox19 is part of the easy option, so it shows the same caption and highlight as Label35.
     ''' </summary>
-    Private Sub TextBox19_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox19_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox19.MouseMove
         Label38.Text = "Písmena - jednoduchá konfigurace"
         RichTextBox1.Text = "Databáze obsahuje pouze malá písmena bez háčků a čárek. Vhodné jen pro absolutní začátečníky."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
@@ -144,14 +144,14 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub TextBox19_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox19_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox19.TextChanged
 
     End Sub
 
     ''' <summary>
     ''' This opens the easy letters test.
     ''' </summary>
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         ' Show is non-modal, so this window stays usable while the test is open. Form30 is the VB
         ' default instance: while it is open, further clicks reuse it instead of opening a second
         ' window, and after it is closed the next access creates a new one.
@@ -163,7 +163,7 @@ Partial Public Class Form1
     ''' Hovering the button gives the same explanation and highlight as hovering the option's label
     ''' and text boxes, so pointing anywhere on the option previews it.
     ''' </summary>
-    Private Sub Button13_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Button13_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button13.MouseMove
         Label38.Text = "Písmena - jednoduchá konfigurace"
         RichTextBox1.Text = "Databáze obsahuje pouze malá písmena bez háčků a čárek. Vhodné jen pro absolutní začátečníky."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
@@ -200,7 +200,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Label31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label31.Click
 
     End Sub
 
@@ -208,7 +208,7 @@ Partial Public Class Form1
     ''' This is the hover handler for the hard letters option. Its body is shared unchanged with
     ''' Label30, Label29, TextBox16, TextBox15 and Button11.
     ''' </summary>
-    Private Sub Label31_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label31_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label31.MouseMove
         ' The caption reads "letters - hard configuration".
         Label38.Text = "Písmena - těžká konfigurace"
         ' The description says much of the test is capitals and accented letters and suits only
@@ -269,7 +269,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Label30 belongs to the hard option, so hovering it shows the hard caption and highlight.
     ''' </summary>
-    Private Sub Label30_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label30_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label30.MouseMove
         Label38.Text = "Písmena - těžká konfigurace"
         RichTextBox1.Text = "Velkou část databáze testu tvoří velká písmena a písmena s diakritikou. Vhodné jen pro pokročilé uživatele."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
@@ -317,7 +317,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Label29 belongs to the hard option, so hovering it shows the hard caption and highlight.
     ''' </summary>
-    Private Sub Label29_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Label29_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label29.MouseMove
         Label38.Text = "Písmena - těžká konfigurace"
         RichTextBox1.Text = "Velkou část databáze testu tvoří velká písmena a písmena s diakritikou. Vhodné jen pro pokročilé uživatele."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
@@ -357,7 +357,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' TextBox16 is one of the two text boxes that turn LightBlue for the hard option.
     ''' </summary>
-    Private Sub TextBox16_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox16_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox16.MouseMove
         Label38.Text = "Písmena - těžká konfigurace"
         RichTextBox1.Text = "Velkou část databáze testu tvoří velká písmena a písmena s diakritikou. Vhodné jen pro pokročilé uživatele."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
@@ -401,7 +401,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' TextBox15 is the other text box that turns LightBlue for the hard option.
     ''' </summary>
-    Private Sub TextBox15_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TextBox15_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox15.MouseMove
         Label38.Text = "Písmena - těžká konfigurace"
         RichTextBox1.Text = "Velkou část databáze testu tvoří velká písmena a písmena s diakritikou. Vhodné jen pro pokročilé uživatele."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
@@ -445,7 +445,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This opens the hard letters test.
     ''' </summary>
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         ' Form36 follows the same default-instance rule as Form30. Repeated clicks while it is
         ' open reuse the window, and closing it lets the next click build a new one.
         Form36.Show()
@@ -455,7 +455,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Button11 previews the hard option the same way its labels and text boxes do.
     ''' </summary>
-    Private Sub Button11_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Button11_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button11.MouseMove
         Label38.Text = "Písmena - těžká konfigurace"
         RichTextBox1.Text = "Velkou část databáze testu tvoří velká písmena a písmena s diakritikou. Vhodné jen pro pokročilé uživatele."
         If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then

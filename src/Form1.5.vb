@@ -14,7 +14,7 @@ Partial Public Class Form1
         ' section is whatever Label1 currently shows, so each Label1 value keeps its own skin
         ' settings. Missing keys fall back to the defaults, so a fresh setup counts as the classic
         ' theme and gets the highlight. Any other theme leaves every colour untouched.
-        If GetSetting(My.Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(My.Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
+        If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
             ' The hovered user-configured section (Panel8, TextBox11, TextBox12) gets LightBlue.
             ' Every other section is reset to its base colour in the same pass. There is no
             ' mouse-leave handler, so the highlight stays until another section is hovered, and
@@ -76,7 +76,7 @@ Partial Public Class Form1
         RichTextBox1.Text = "Plně konfigurovatelný test. Lze měnit jeho databázi písmen, stejně tak jako časový limit."
         ' The same theme check as in the other hover handlers. Outside the classic theme, hovering
         ' only changes the title and description text.
-        If GetSetting(My.Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(My.Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
+        If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
             Panel8.BackColor = Color.LightBlue
             TextBox12.BackColor = Color.LightBlue 'košíček
             TextBox11.BackColor = Color.LightBlue 'rozcestník
@@ -122,7 +122,7 @@ Partial Public Class Form1
             ' A missing key reads as "ano", so a test that has never been saved is treated as not
             ' configured. Only the exact value "ano" blocks the start; any other stored value lets
             ' the test run.
-            If GetSetting(My.Application.ProductName, Label1.Text, "test-p1-Q", "ano") = "ano" Then
+            If GetSetting(Application.ProductName, Label1.Text, "test-p1-Q", "ano") = "ano" Then
                 ' vbCr splits the message into two lines. The second line names the configure
                 ' button that sets up the test and makes it startable.
                 MsgBox("Vámi zvolený uživatelsky konfigurovaný test nelze spustit, protože zatím není nakonfigurovaný." + vbCr + "Chcete-li jej nakonfigurovat, klepněte na tlačítko Konfigurovat...", MsgBoxStyle.Critical) 'test 1 neexistuje
@@ -140,7 +140,7 @@ Partial Public Class Form1
             End If
         End If
         If ComboBox1.Text = "Test 2" Then 'test 2
-            If GetSetting(My.Application.ProductName, Label1.Text, "test-p2-Q", "ano") = "ano" Then
+            If GetSetting(Application.ProductName, Label1.Text, "test-p2-Q", "ano") = "ano" Then
                 MsgBox("Vámi zvolený uživatelsky konfigurovaný test nelze spustit, protože zatím není nakonfigurovaný." + vbCr + "Chcete-li jej nakonfigurovat, klepněte na tlačítko Konfigurovat...", MsgBoxStyle.Critical) 'test 2 neexistuje
             Else
                 Form48.Show() 'test 2 existuje
@@ -150,7 +150,7 @@ Partial Public Class Form1
             End If
         End If
         If ComboBox1.Text = "Test 3" Then 'test 3
-            If GetSetting(My.Application.ProductName, Label1.Text, "test-p3-Q", "ano") = "ano" Then
+            If GetSetting(Application.ProductName, Label1.Text, "test-p3-Q", "ano") = "ano" Then
                 MsgBox("Vámi zvolený uživatelsky konfigurovaný test nelze spustit, protože zatím není nakonfigurovaný." + vbCr + "Chcete-li jej nakonfigurovat, klepněte na tlačítko Konfigurovat...", MsgBoxStyle.Critical) 'test 3 neexistuje
             Else
                 Form48.Show() 'test 3 existuje
@@ -160,7 +160,7 @@ Partial Public Class Form1
             End If
         End If
         If ComboBox1.Text = "Test 4" Then 'test 4
-            If GetSetting(My.Application.ProductName, Label1.Text, "test-p4-Q", "ano") = "ano" Then
+            If GetSetting(Application.ProductName, Label1.Text, "test-p4-Q", "ano") = "ano" Then
                 MsgBox("Vámi zvolený uživatelsky konfigurovaný test nelze spustit, protože zatím není nakonfigurovaný." + vbCr + "Chcete-li jej nakonfigurovat, klepněte na tlačítko Konfigurovat...", MsgBoxStyle.Critical) 'test 4 neexistuje
             Else
                 Form48.Show() 'test 4 existuje
@@ -178,7 +178,7 @@ Partial Public Class Form1
     Private Sub Button9_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button9.MouseMove
         Label38.Text = "Písmena - uživatelsky definovaná konfigurace"
         RichTextBox1.Text = "Plně konfigurovatelný test. Lze měnit jeho databázi písmen, stejně tak jako časový limit."
-        If GetSetting(My.Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(My.Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
+        If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
             Panel8.BackColor = Color.LightBlue
             TextBox12.BackColor = Color.LightBlue 'košíček
             TextBox11.BackColor = Color.LightBlue 'rozcestník
@@ -235,7 +235,7 @@ Partial Public Class Form1
         ' repeats the two registry reads. Any work added here runs just as often.
         Label38.Text = "Slova - jednoduchá konfigurace"
         RichTextBox1.Text = "Slova v databázi testu jsou kratší a neobsahují diakritiku. Nevhodné pro uživatele obeznámenější s psaním na klávesnici."
-        If GetSetting(My.Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(My.Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
+        If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
             ' The simple words section (Panel3, TextBox1, TextBox2) gets Bisque. Panel8, TextBox11
             ' and TextBox12 go back to SkyBlue here, which clears the LightBlue set by the
             ' user-configured handlers. If a control is left out of this list, two sections stay
@@ -284,7 +284,7 @@ Partial Public Class Form1
     Private Sub Label9_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label9.MouseMove
         Label38.Text = "Slova - jednoduchá konfigurace"
         RichTextBox1.Text = "Slova v databázi testu jsou kratší a neobsahují diakritiku. Nevhodné pro uživatele obeznámenější s psaním na klávesnici."
-        If GetSetting(My.Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(My.Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
+        If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
             Panel3.BackColor = Color.Bisque
             TextBox1.BackColor = Color.Bisque 'písmena
             TextBox2.BackColor = Color.Bisque 'slova
@@ -330,7 +330,7 @@ Partial Public Class Form1
     Private Sub Label10_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label10.MouseMove
         Label38.Text = "Slova - jednoduchá konfigurace"
         RichTextBox1.Text = "Slova v databázi testu jsou kratší a neobsahují diakritiku. Nevhodné pro uživatele obeznámenější s psaním na klávesnici."
-        If GetSetting(My.Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(My.Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
+        If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
             Panel3.BackColor = Color.Bisque
             TextBox1.BackColor = Color.Bisque 'písmena
             TextBox2.BackColor = Color.Bisque 'slova
@@ -371,7 +371,7 @@ Partial Public Class Form1
     Private Sub TextBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox1.MouseMove
         Label38.Text = "Slova - jednoduchá konfigurace"
         RichTextBox1.Text = "Slova v databázi testu jsou kratší a neobsahují diakritiku. Nevhodné pro uživatele obeznámenější s psaním na klávesnici."
-        If GetSetting(My.Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(My.Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
+        If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
             Panel3.BackColor = Color.Bisque
             TextBox1.BackColor = Color.Bisque 'písmena
             TextBox2.BackColor = Color.Bisque 'slova
@@ -416,7 +416,7 @@ Partial Public Class Form1
     Private Sub TextBox2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox2.MouseMove
         Label38.Text = "Slova - jednoduchá konfigurace"
         RichTextBox1.Text = "Slova v databázi testu jsou kratší a neobsahují diakritiku. Nevhodné pro uživatele obeznámenější s psaním na klávesnici."
-        If GetSetting(My.Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(My.Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
+        If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
             Panel3.BackColor = Color.Bisque
             TextBox1.BackColor = Color.Bisque 'písmena
             TextBox2.BackColor = Color.Bisque 'slova
@@ -474,7 +474,7 @@ Partial Public Class Form1
     Private Sub Button1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseMove
         Label38.Text = "Slova - jednoduchá konfigurace"
         RichTextBox1.Text = "Slova v databázi testu jsou kratší a neobsahují diakritiku. Nevhodné pro uživatele obeznámenější s psaním na klávesnici."
-        If GetSetting(My.Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(My.Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
+        If GetSetting(Application.ProductName, Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
             Panel3.BackColor = Color.Bisque
             TextBox1.BackColor = Color.Bisque 'písmena
             TextBox2.BackColor = Color.Bisque 'slova
@@ -510,5 +510,203 @@ Partial Public Class Form1
             TextBox12.BackColor = Color.SkyBlue
             TextBox11.BackColor = Color.SkyBlue
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Hover handler for the user-defined letter test. The same body is repeated in the Label24,
+    ''' Label23, TextBox12, TextBox11, Button8 and Button9 handlers. A change to the colours or
+    ''' texts must be made in all seven copies, or the result will depend on which control the
+    ''' pointer crosses.
+    ''' </summary>
+    Private Sub Label25_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label25.MouseMove
+        ' The highlighted controls, Panel8, TextBox12 and TextBox11, are set first and are left
+        ' out of the reset lists below, so they keep LightBlue. Adding one of them to a reset list
+        ' would undo the highlight.
+        Panel8.BackColor = Color.LightBlue
+        TextBox12.BackColor = Color.LightBlue
+        TextBox11.BackColor = Color.LightBlue
+        ' Every hover handler overwrites RichTextBox1 (description) and Label38 (heading). The
+        ' group hovered last decides what both show.
+        RichTextBox1.Text = "Plně konfigurovatelný test. Lze měnit jeho databázi písmen, stejně tak jako časový limit."
+        Label38.Text = "Písmena - uživatelsky definovaná konfigurace"
+
+        ' Every control that another hover handler can highlight is put back to its resting colour
+        ' here: PeachPuff for one set, SkyBlue for the other. Panel3, TextBox1 and TextBox2 are in
+        ' this list because the Label10 handler paints them Bisque. If one were left out, that
+        ' group's highlight would stay after the pointer moves here.
+        Panel6.BackColor = Color.PeachPuff
+        Panel7.BackColor = Color.PeachPuff
+        Panel5.BackColor = Color.PeachPuff
+        Panel4.BackColor = Color.PeachPuff
+
+        Panel3.BackColor = Color.PeachPuff
+        Panel9.BackColor = Color.SkyBlue
+        Panel10.BackColor = Color.SkyBlue
+        Panel11.BackColor = Color.SkyBlue
+        Panel12.BackColor = Color.SkyBlue
+
+        TextBox8.BackColor = Color.PeachPuff
+        TextBox7.BackColor = Color.PeachPuff
+        TextBox10.BackColor = Color.PeachPuff
+        TextBox9.BackColor = Color.PeachPuff
+        TextBox6.BackColor = Color.PeachPuff
+        TextBox5.BackColor = Color.PeachPuff
+        TextBox4.BackColor = Color.PeachPuff
+        TextBox3.BackColor = Color.PeachPuff
+        TextBox2.BackColor = Color.PeachPuff
+        TextBox1.BackColor = Color.PeachPuff
+
+        ' MouseMove fires on every pointer move, so this body runs many times while the pointer
+        ' stays over the control. Each run assigns the same values, so repeats change nothing
+        ' visible.
+        TextBox20.BackColor = Color.SkyBlue
+        TextBox19.BackColor = Color.SkyBlue
+        TextBox18.BackColor = Color.SkyBlue
+        TextBox17.BackColor = Color.SkyBlue
+        TextBox16.BackColor = Color.SkyBlue
+        TextBox15.BackColor = Color.SkyBlue
+        TextBox14.BackColor = Color.SkyBlue
+        TextBox13.BackColor = Color.SkyBlue
+
+
+    End Sub
+
+    Private Sub Label24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label24.Click
+
+    End Sub
+
+    ''' <summary>
+    ''' Same body as the Label25 handler. Keep the copies identical.
+    ''' </summary>
+    Private Sub Label24_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label24.MouseMove
+        Panel8.BackColor = Color.LightBlue
+        TextBox12.BackColor = Color.LightBlue
+        TextBox11.BackColor = Color.LightBlue
+        Label38.Text = "Písmena - uživatelsky definovaná konfigurace"
+        RichTextBox1.Text = "Plně konfigurovatelný test. Lze měnit jeho databázi písmen, stejně tak jako časový limit."
+        Panel6.BackColor = Color.PeachPuff
+        Panel7.BackColor = Color.PeachPuff
+        Panel5.BackColor = Color.PeachPuff
+        Panel4.BackColor = Color.PeachPuff
+
+        Panel3.BackColor = Color.PeachPuff
+        Panel9.BackColor = Color.SkyBlue
+        Panel10.BackColor = Color.SkyBlue
+        Panel11.BackColor = Color.SkyBlue
+        Panel12.BackColor = Color.SkyBlue
+
+        TextBox8.BackColor = Color.PeachPuff
+        TextBox7.BackColor = Color.PeachPuff
+        TextBox10.BackColor = Color.PeachPuff
+        TextBox9.BackColor = Color.PeachPuff
+        TextBox6.BackColor = Color.PeachPuff
+        TextBox5.BackColor = Color.PeachPuff
+        TextBox4.BackColor = Color.PeachPuff
+        TextBox3.BackColor = Color.PeachPuff
+        TextBox2.BackColor = Color.PeachPuff
+        TextBox1.BackColor = Color.PeachPuff
+
+        TextBox20.BackColor = Color.SkyBlue
+        TextBox19.BackColor = Color.SkyBlue
+        TextBox18.BackColor = Color.SkyBlue
+        TextBox17.BackColor = Color.SkyBlue
+        TextBox16.BackColor = Color.SkyBlue
+        TextBox15.BackColor = Color.SkyBlue
+        TextBox14.BackColor = Color.SkyBlue
+        TextBox13.BackColor = Color.SkyBlue
+
+    End Sub
+
+    Private Sub Label23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label23.Click
+
+    End Sub
+
+    ''' <summary>
+    ''' Same body as the Label25 handler. Keep the copies identical.
+    ''' </summary>
+    Private Sub Label23_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label23.MouseMove
+        Panel8.BackColor = Color.LightBlue
+        TextBox12.BackColor = Color.LightBlue
+        TextBox11.BackColor = Color.LightBlue
+        RichTextBox1.Text = "Plně konfigurovatelný test. Lze měnit jeho databázi písmen, stejně tak jako časový limit."
+        Label38.Text = "Písmena - uživatelsky definovaná konfigurace"
+
+        Panel6.BackColor = Color.PeachPuff
+        Panel7.BackColor = Color.PeachPuff
+        Panel5.BackColor = Color.PeachPuff
+        Panel4.BackColor = Color.PeachPuff
+
+        Panel3.BackColor = Color.PeachPuff
+        Panel9.BackColor = Color.SkyBlue
+        Panel10.BackColor = Color.SkyBlue
+        Panel11.BackColor = Color.SkyBlue
+        Panel12.BackColor = Color.SkyBlue
+
+        TextBox8.BackColor = Color.PeachPuff
+        TextBox7.BackColor = Color.PeachPuff
+        TextBox10.BackColor = Color.PeachPuff
+        TextBox9.BackColor = Color.PeachPuff
+        TextBox6.BackColor = Color.PeachPuff
+        TextBox5.BackColor = Color.PeachPuff
+        TextBox4.BackColor = Color.PeachPuff
+        TextBox3.BackColor = Color.PeachPuff
+        TextBox2.BackColor = Color.PeachPuff
+        TextBox1.BackColor = Color.PeachPuff
+
+        TextBox20.BackColor = Color.SkyBlue
+        TextBox19.BackColor = Color.SkyBlue
+        TextBox18.BackColor = Color.SkyBlue
+        TextBox17.BackColor = Color.SkyBlue
+        TextBox16.BackColor = Color.SkyBlue
+        TextBox15.BackColor = Color.SkyBlue
+        TextBox14.BackColor = Color.SkyBlue
+        TextBox13.BackColor = Color.SkyBlue
+
+    End Sub
+
+    ''' <summary>
+    ''' Same body as the Label25 handler. Keep the copies identical.
+    ''' </summary>
+    Private Sub TextBox12_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox12.MouseMove
+        Panel8.BackColor = Color.LightBlue
+        TextBox12.BackColor = Color.LightBlue
+        TextBox11.BackColor = Color.LightBlue
+        Label38.Text = "Písmena - uživatelsky definovaná konfigurace"
+        RichTextBox1.Text = "Plně konfigurovatelný test. Lze měnit jeho databázi písmen, stejně tak jako časový limit."
+        Panel6.BackColor = Color.PeachPuff
+        Panel7.BackColor = Color.PeachPuff
+        Panel5.BackColor = Color.PeachPuff
+        Panel4.BackColor = Color.PeachPuff
+
+        Panel3.BackColor = Color.PeachPuff
+        Panel9.BackColor = Color.SkyBlue
+        Panel10.BackColor = Color.SkyBlue
+        Panel11.BackColor = Color.SkyBlue
+        Panel12.BackColor = Color.SkyBlue
+
+        TextBox8.BackColor = Color.PeachPuff
+        TextBox7.BackColor = Color.PeachPuff
+        TextBox10.BackColor = Color.PeachPuff
+        TextBox9.BackColor = Color.PeachPuff
+        TextBox6.BackColor = Color.PeachPuff
+        TextBox5.BackColor = Color.PeachPuff
+        TextBox4.BackColor = Color.PeachPuff
+        TextBox3.BackColor = Color.PeachPuff
+        TextBox2.BackColor = Color.PeachPuff
+        TextBox1.BackColor = Color.PeachPuff
+
+        TextBox20.BackColor = Color.SkyBlue
+        TextBox19.BackColor = Color.SkyBlue
+        TextBox18.BackColor = Color.SkyBlue
+        TextBox17.BackColor = Color.SkyBlue
+        TextBox16.BackColor = Color.SkyBlue
+        TextBox15.BackColor = Color.SkyBlue
+        TextBox14.BackColor = Color.SkyBlue
+        TextBox13.BackColor = Color.SkyBlue
+
+    End Sub
+
+    Private Sub TextBox12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox12.TextChanged
+
     End Sub
 End Class

@@ -23,10 +23,9 @@ Partial Public Class Form1
 #Region "Zobrazení okna aktualizace"
 
     Private Sub VyhledatAktualizaceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VyhledatAktualizaceToolStripMenuItem.Click
-        Form10.Show()
-        ' Label2 is set after Show(). Form10's Load, raised by Show() on the form's first display,
-        ' therefore runs before the value is "ne".
+        ' Label2 is set before Show(), so Form10's Load already sees "ne".
         Form10.Label2.Text = "ne"
+        Form10.Show()
     End Sub
 
 #End Region
@@ -134,39 +133,39 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub MenuStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MenuStrip1.ItemClicked
 
     End Sub
 
-    Private Sub MenuStrip1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub MenuStrip1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuStrip1.MouseMove
 
     End Sub
     Private Sub Panel2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
     End Sub
 
-    Private Sub SpustitPrůvodceProgramemPísmenkaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SpustitPrůvodceProgramemPísmenkaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpustitPrůvodceProgramemPísmenkaToolStripMenuItem.Click
         Form25.Show()
     End Sub
 
-    Private Sub SpustitPrůvodceProgramemPísmenkaToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub SpustitPrůvodceProgramemPísmenkaToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SpustitPrůvodceProgramemPísmenkaToolStripMenuItem.MouseMove
         Popis.Text = "Průvodce vás provede základními funkcemi programu Písmenka"
     End Sub
 
-    Private Sub UpravitÚčetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpravitÚčetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpravitÚčetToolStripMenuItem.Click
         Form12.Show()
     End Sub
 
-    Private Sub SmazatÚčetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SmazatÚčetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SmazatÚčetToolStripMenuItem.Click
         ' Label6 is set before Show(), so Form6 already holds "sekundar" when its Load runs.
         Form6.Label6.Text = "sekundar"
         Form6.Show()
     End Sub
 
-    Private Sub SmazatÚčetToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub SmazatÚčetToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SmazatÚčetToolStripMenuItem.MouseMove
         Popis.Text = "Smazání vašeho účtu"
     End Sub
 
-    Private Sub UložitUživatelskáNastaveníToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UložitUživatelskáNastaveníToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UložitUživatelskáNastaveníToolStripMenuItem.Click
         ' The three view flags are also saved on every toggle click. Here they are written again
         ' from the controls' current visibility, followed by the test results.
         If ToolStrip1.Visible = True Then
@@ -187,26 +186,37 @@ Partial Public Class Form1
             SaveSetting(Application.ProductName, Label1.Text, "popis", "ne")
         End If
 
-        ' The key pairs are crossed for tests 2 and 3. "test2a" takes TextBox4 and "test2b" takes
-        ' TextBox3, and "test3a" takes TextBox6 and "test3b" takes TextBox5. Test 1 follows box
-        ' order. Code that reads these keys back has to use the same pairing. Only tests 1 to 3
-        ' are written here.
+        ' The key pairs are crossed from test 2 on: "test2a" takes TextBox4 and "test2b" takes
+        ' TextBox3, and so on, as in FormClosing. Test 1 follows box order. Code that reads these
+        ' keys back has to use the same pairing.
         SaveSetting(Application.ProductName, Label1.Text, "test1a", TextBox1.Text)
         SaveSetting(Application.ProductName, Label1.Text, "test1b", TextBox2.Text)
         SaveSetting(Application.ProductName, Label1.Text, "test2a", TextBox4.Text)
         SaveSetting(Application.ProductName, Label1.Text, "test2b", TextBox3.Text)
         SaveSetting(Application.ProductName, Label1.Text, "test3a", TextBox6.Text)
         SaveSetting(Application.ProductName, Label1.Text, "test3b", TextBox5.Text)
+        SaveSetting(Application.ProductName, Label1.Text, "test4a", TextBox8.Text)
+        SaveSetting(Application.ProductName, Label1.Text, "test4b", TextBox7.Text)
+        SaveSetting(Application.ProductName, Label1.Text, "test5a", TextBox20.Text)
+        SaveSetting(Application.ProductName, Label1.Text, "test5b", TextBox19.Text)
+        SaveSetting(Application.ProductName, Label1.Text, "test6a", TextBox18.Text)
+        SaveSetting(Application.ProductName, Label1.Text, "test6b", TextBox17.Text)
+        SaveSetting(Application.ProductName, Label1.Text, "test7a", TextBox16.Text)
+        SaveSetting(Application.ProductName, Label1.Text, "test7b", TextBox15.Text)
+        SaveSetting(Application.ProductName, Label1.Text, "test8a", TextBox14.Text)
+        SaveSetting(Application.ProductName, Label1.Text, "test8b", TextBox13.Text)
+        SaveSetting(Application.ProductName, Label1.Text, "test-s", ComboBox2.Text)
+        SaveSetting(Application.ProductName, Label1.Text, "test-p", ComboBox1.Text)
     End Sub
 
-    Private Sub UložitUživatelskáNastaveníToolStripMenuItem_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UložitUživatelskáNastaveníToolStripMenuItem_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UložitUživatelskáNastaveníToolStripMenuItem.MouseLeave
     End Sub
 
-    Private Sub UložitUživatelskáNastaveníToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub UložitUživatelskáNastaveníToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles UložitUživatelskáNastaveníToolStripMenuItem.MouseMove
         Popis.Text = "Uloží dosud neuložené výsledky testů"
     End Sub
 
-    Private Sub OdhlásitSeBezUloženíNastaveníToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OdhlásitSeBezUloženíNastaveníToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OdhlásitSeBezUloženíNastaveníToolStripMenuItem.Click
         ' Label41 is set to "ne" before Me.Close(), so anything raised while the form closes
         ' already sees that value. The plain logout and exit handlers leave Label41 untouched.
         Label41.Text = "ne"
@@ -214,38 +224,38 @@ Partial Public Class Form1
         Me.Close()
     End Sub
 
-    Private Sub OdhlásitSeBezUloženíNastaveníToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub OdhlásitSeBezUloženíNastaveníToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles OdhlásitSeBezUloženíNastaveníToolStripMenuItem.MouseMove
         Popis.Text = "Odhlásí aktuálně přihlášeného uživatele bez uložení nastavení"
     End Sub
 
-    Private Sub UkončitProgramBezUloženíNastaveníToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UkončitProgramBezUloženíNastaveníToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UkončitProgramBezUloženíNastaveníToolStripMenuItem.Click
         ' This sets the same flag as the logout-without-saving handler, and it must likewise come
         ' before Close.
         Label41.Text = "ne"
         Me.Close()
     End Sub
 
-    Private Sub UkončitProgramBezUloženíNastaveníToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub UkončitProgramBezUloženíNastaveníToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles UkončitProgramBezUloženíNastaveníToolStripMenuItem.MouseMove
         Popis.Text = "Ukončí Písmenka bez uložení nastavení"
     End Sub
 
-    Private Sub NastaveníToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub NastaveníToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NastaveníToolStripMenuItem.MouseMove
         Popis.Text = "Otevře formulář s pokročilým nastavením programu"
     End Sub
 
-    Private Sub OdhlásitSeToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub OdhlásitSeToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles OdhlásitSeToolStripMenuItem.MouseMove
         Popis.Text = "Odhlásí aktuálně přihlášeného uživatele"
     End Sub
-    Private Sub UkončitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UkončitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UkončitToolStripMenuItem.Click
         Me.Close()
     End Sub
 
-    Private Sub UkončitToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub UkončitToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles UkončitToolStripMenuItem.MouseMove
         Popis.Text = "Ukončí Písmenka"
     End Sub
 
 
-    Private Sub MenuNastroj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuNastroj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuNastroj.Click
         ' Checked is a Boolean, so one of the first two branches always runs and the Else is never
         ' reached. The choice is saved at once, independent of the save-settings item.
         If MenuNastroj.Checked = True Then
@@ -262,7 +272,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuNastroj_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub MenuNastroj_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuNastroj.MouseMove
         ' This reads Checked, so the status text describes what the next click will do, not the
         ' current state.
         If MenuNastroj.Checked = True Then
@@ -273,7 +283,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub MenuStav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuStav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuStav.Click
         ' As with the toolbar, the status bar flag is saved immediately on each click.
         If MenuStav.Checked = True Then
             StatusStrip1.Visible = False
@@ -289,7 +299,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub MenuStav_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub MenuStav_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MenuStav.MouseMove
         ' The status text names the action of the next click.
         If MenuStav.Checked = True Then
             Popis.Text = "Skryje stavový řádek"
@@ -331,11 +341,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub TémataNápovědyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TémataNápovědyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TémataNápovědyToolStripMenuItem.Click
         Form26.Show()
     End Sub
 
-    Private Sub LicenčníUjednáníToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub LicenčníUjednáníToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles LicenčníUjednáníToolStripMenuItem.MouseMove
         Popis.Text = "Zobrazí formulář s užitečnými tipy"
     End Sub
 
@@ -343,77 +353,77 @@ Partial Public Class Form1
         Popis.Text = "Zobrazí internetovou stránku s novými verzemi Písmenek"
     End Sub
 
-    Private Sub OProgramuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OProgramuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OProgramuToolStripMenuItem.Click
         Form15.Show()
     End Sub
 
-    Private Sub OProgramuToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub OProgramuToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles OProgramuToolStripMenuItem.MouseMove
         Popis.Text = "Zobrazí stručné informace o programu Písmenka"
     End Sub
-    Private Sub TémataNápovědyToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TémataNápovědyToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TémataNápovědyToolStripMenuItem.MouseMove
         Popis.Text = "Zobrazí podrobnou nápovědu programu Písmenka"
     End Sub
 
 
-    Private Sub TestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub TestToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TestToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TestToolStripMenuItem.MouseMove
         Popis.Text = ""
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
 
     End Sub
 
-    Private Sub ToolStripMenuItem1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ToolStripMenuItem1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ToolStripMenuItem1.MouseMove
         Popis.Text = ""
     End Sub
 
-    Private Sub UloženíNastaveníToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UloženíNastaveníToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UloženíNastaveníToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub UloženíNastaveníToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub UloženíNastaveníToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles UloženíNastaveníToolStripMenuItem.MouseMove
         Popis.Text = ""
     End Sub
 
-    Private Sub SlovaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SlovaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SlovaToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub SlovaToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub SlovaToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SlovaToolStripMenuItem.MouseMove
         Popis.Text = "Výběr testů písmen"
     End Sub
 
-    Private Sub PísmenaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PísmenaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PísmenaToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub PísmenaToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PísmenaToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PísmenaToolStripMenuItem.MouseMove
         Popis.Text = "Výběr testů slov"
     End Sub
 
 
-    Private Sub UpravitÚčetToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub UpravitÚčetToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles UpravitÚčetToolStripMenuItem.MouseMove
         Popis.Text = "Úprava hesla a avatara vašeho účtu"
     End Sub
 
-    Private Sub ProgramToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ProgramToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProgramToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub ProgramToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ProgramToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ProgramToolStripMenuItem.MouseMove
         Popis.Text = ""
     End Sub
 
-    Private Sub ZobrazitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ZobrazitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZobrazitToolStripMenuItem.Click
 
     End Sub
 
 
-    Private Sub ZobrazitToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ZobrazitToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ZobrazitToolStripMenuItem.MouseMove
         Popis.Text = ""
     End Sub
 
@@ -421,39 +431,39 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub NápovědaToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub NápovědaToolStripMenuItem_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NápovědaToolStripMenuItem.MouseMove
         Popis.Text = ""
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Form12.Show()
     End Sub
 
-    Private Sub OdhlásitSeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OdhlásitSeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OdhlásitSeToolStripMenuItem.Click
         ' Form3 is shown before this form closes.
         Form3.Show()
         Me.Close()
     End Sub
 
-    Private Sub JednoduchýTestToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JednoduchýTestToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JednoduchýTestToolStripMenuItem1.Click
         Form2.Show()
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         Form8.Show()
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         ' Form3 is shown before this form closes, the same order as the logout menu item.
         Form3.Show()
         Me.Close()
     End Sub
 
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
         Me.Close()
     End Sub
 
-    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
         Form9.Show()
     End Sub
 
@@ -526,9 +536,9 @@ Partial Public Class Form1
         Form8.TabControl1.SelectedIndex = 2
     End Sub
 
-    Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSplitButton1.ButtonClick
         Form8.Show()
-        Form8.TabPage3.Select()
+        Form8.TabControl1.SelectedIndex = 2
     End Sub
 #End Region
 
@@ -541,7 +551,7 @@ Partial Public Class Form1
         Form16.Web1.Navigate("http://homepage.example")
     End Sub
 
-    Private Sub NavštívitFórumToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NavštívitFórumToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NavštívitFórumToolStripMenuItem.Click
         Form16.Show()
         ' As with the home page, the text shown and the address navigated must stay the same
         ' string.
@@ -558,44 +568,44 @@ Partial Public Class Form1
 
 #Region "Upozornění"
 
-    Private Sub PokročilýTetsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PokročilýTetsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PokročilýTetsToolStripMenuItem.Click
         Form18.Show()
     End Sub
 
-    Private Sub TěžkýTeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TěžkýTeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TěžkýTeToolStripMenuItem.Click
         Form21.Show()
     End Sub
 
 
 #End Region
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Form25.Show()
     End Sub
 
-    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
 
         Form26.Show()
     End Sub
 
-    Private Sub TestOriginálníchPísmenekToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TestOriginálníchPísmenekToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestOriginálníchPísmenekToolStripMenuItem1.Click
         Form27.Show()
     End Sub
 
-    Private Sub JednoduchýTestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JednoduchýTestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JednoduchýTestToolStripMenuItem.Click
         Form30.Show()
     End Sub
 
 
-    Private Sub PokročilýTestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PokročilýTestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PokročilýTestToolStripMenuItem.Click
         Form33.Show()
     End Sub
 
-    Private Sub TěžkýTestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TěžkýTestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TěžkýTestToolStripMenuItem.Click
         Form36.Show()
     End Sub
 
-    Private Sub TestOriginálníchPísmenekToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TestOriginálníchPísmenekToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestOriginálníchPísmenekToolStripMenuItem.Click
         Form39.Show()
     End Sub
 

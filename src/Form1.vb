@@ -56,7 +56,7 @@ Partial Public Class Form1
         MsgBox("Copyright 2007 Petr Svoboda" & Chr(13) & "Alpha build 1000", MsgBoxStyle.Information)
     End Sub
 
-    Private Sub Form1_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         ' Reset on every loss of focus, so the description shown never outlives the window being
         ' active.
         RichTextBox1.Text = "Není vybrán žádný test."

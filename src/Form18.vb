@@ -2081,7 +2081,7 @@ Public Class Form18
             Label5.Text = "rádio"
             Timer2.Enabled = False
         End If
-        If Label3.Text = "500" Then
+        If Label3.Text = "499" Then
             Label5.Text = "přijímač"
             Timer2.Enabled = False
         End If
@@ -2363,6 +2363,8 @@ Public Class Form18
     ''' whatever the timer lines above it did.
     ''' </summary>
     Private Sub PauzaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauzaToolStripMenuItem.Click
+        ' CheckBox1 is disabled before the start, after the end and while the stop dialog is open.
+        If CheckBox1.Enabled = False Then Exit Sub
         If CheckBox1.Checked Then
             Timer1.Enabled = False
             Timer2.Enabled = False

@@ -2583,7 +2583,7 @@ Public Class Form2
             Timer2.Enabled = False
         End If
 
-        If Label3.Text = "500" Then
+        If Label3.Text = "499" Then
             Label5.Text = "koktejl"
             Timer2.Enabled = False
         End If
@@ -2994,6 +2994,8 @@ Public Class Form2
     ''' cleared to 0 when the countdown ends or an early stop is requested.
     ''' </summary>
     Private Sub PauzaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauzaToolStripMenuItem.Click
+        ' CheckBox1 is disabled before the start, after the end and while the stop dialog is open.
+        If CheckBox1.Enabled = False Then Exit Sub
 
         ' The item works as a toggle that mirrors CheckBox1. The state it leaves is decided by
         ' CheckBox1_CheckedChanged, which the Checked assignments below trigger.

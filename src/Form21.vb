@@ -2593,7 +2593,7 @@ Public Class Form21
             Timer2.Enabled = False
         End If
 
-        If Label3.Text = "500" Then
+        If Label3.Text = "499" Then
             Label5.Text = "vyčerpávající válka"
             Timer2.Enabled = False
         End If
@@ -2621,7 +2621,7 @@ Public Class Form21
         Button1.Enabled = False
         Button2.Enabled = True
         ' CheckBox1 is disabled in the designer, and enabling it here is what allows pausing from
-        ' the box. The Ctrl+P item does not depend on it.
+        ' the box and through the Ctrl+P item.
         CheckBox1.Enabled = True
         TextBox1.Enabled = True
         ' Focus only takes effect on an enabled control, so TextBox1 is enabled first.
@@ -2925,11 +2925,12 @@ Public Class Form21
     ''' The menu item carries the Ctrl+P shortcut. Setting CheckBox1.Checked at the end raises
     ''' CheckBox1_CheckedChanged at once. That handler's branch then decides the final state, not
     ''' the lines above it. When the test is paused, this ends as a resume, with Timer1, Timer4 and
-    ''' the text box back on. When the test is running, it ends as a pause. Nothing here checks
-    ''' whether a test is running or whether CheckBox1 is enabled. Only clearing ShortcutKeys, in
-    ''' Timer1_Tick and Button2_Click, stops it.
+    ''' the text box back on. When the test is running, it ends as a pause. While CheckBox1 is
+    ''' disabled it does nothing.
     ''' </summary>
     Private Sub PauzaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauzaToolStripMenuItem.Click
+        ' CheckBox1 is disabled before the start, after the end and while the stop dialog is open.
+        If CheckBox1.Enabled = False Then Exit Sub
 
         If CheckBox1.Checked = True Then
             Timer1.Enabled = False

@@ -46,7 +46,7 @@ Public Class Form27
             PauzaToolStripMenuItem.ShortcutKeys = Keys.None
             Button2.Enabled = False
             ' Summary text for Form28, built from the final count in Label7.
-            Form28.RichTextBox1.Text = "Druh testu: Slova - uživatelsky definovaná konfigurace; časový limit: 60 sekund; počet napsaných slov: " & Label7.Text & " ; Tento soubor byl vytvořen aplikací Písmenka 2007 Pro."
+            Form28.RichTextBox1.Text = "Druh testu: Slova - konfigurace původních Písmenek; časový limit: 60 sekund; počet napsaných slov: " & Label7.Text & " ; Tento soubor byl vytvořen aplikací Písmenka 2007 Pro."
             PauzaToolStripMenuItem.ShortcutKeys = Keys.None
         End If
     End Sub
@@ -912,6 +912,8 @@ Public Class Form27
     End Sub
 
     Private Sub PauzaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauzaToolStripMenuItem.Click
+        ' CheckBox1 is disabled before the start, after the end and while the stop dialog is open.
+        If CheckBox1.Enabled = False Then Exit Sub
         If CheckBox1.Checked = True Then
             Timer1.Enabled = False
             Timer2.Enabled = False

@@ -661,10 +661,11 @@ Public Class Form39
 
     ''' <summary>
     ''' Ctrl+P toggles the check box. Changing Checked raises CheckedChanged, which runs its own
-    ''' timer handling again after this block.
+    ''' timer handling again after this block. Like the check box, it acts only during a test.
     ''' </summary>
     Private Sub PauzaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauzaToolStripMenuItem.Click
 
+        If CheckBox1.Enabled = False Then Exit Sub
         If CheckBox1.Checked = True Then
             Timer1.Enabled = False
             Timer2.Enabled = False

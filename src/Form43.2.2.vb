@@ -341,7 +341,7 @@ Partial Public Class Form43
         Else
             ' Reached for a numeric time outside the accepted bounds. Non-numeric or blank input
             ' does not come here; it goes to chyba, which shows the same text.
-            MsgBox("Doba testování musí být zadaná v rozmezí od 0 do 84 sekund.", MsgBoxStyle.Critical, Nothing)
+            MsgBox("Doba testování musí být zadaná v rozmezí od 1 do 84 sekund.", MsgBoxStyle.Critical, Nothing)
         End If
         ' Without this Exit Sub, the normal path would fall through into chyba and show the error
         ' message after every save, including a successful one.
@@ -349,7 +349,7 @@ Partial Public Class Form43
 chyba:
         ' This repeats the range message word for word. Every error caught by On Error, such as a
         ' failed SaveSetting, therefore reaches the user as a complaint about the time limit.
-        MsgBox("Doba testování musí být zadaná v rozmezí od 0 do 84 sekund.", MsgBoxStyle.Critical, Nothing)
+        MsgBox("Doba testování musí být zadaná v rozmezí od 1 do 84 sekund.", MsgBoxStyle.Critical, Nothing)
 
     End Sub
 

@@ -18,17 +18,17 @@ Partial Public Class Form44
     End Sub
 
     Private Sub Timer3_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
-        ' The text is converted to a number for the addition. It counts 1 to 63, then wraps: "63"
-        ' + 1 gives 64, which is reset to "1".
+        ' The text is converted to a number for the addition. It counts 1 to 64, then wraps: "64"
+        ' + 1 gives 65, which is reset to "1".
         Label3.Text = Label3.Text + 1
-        If Label3.Text = "64" Then Label3.Text = "1"
+        If Label3.Text = "65" Then Label3.Text = "1"
     End Sub
     Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
 
         ' Label4 is the real counter here, and Label3 only mirrors it. While Timer5 runs, both
-        ' show the same value in the range 1 to 63.
+        ' show the same value in the range 1 to 64.
         Label4.Text = Label4.Text + 1
-        If Label4.Text = "64" Then Label4.Text = "1"
+        If Label4.Text = "65" Then Label4.Text = "1"
         Label3.Text = Label4.Text
     End Sub
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
@@ -45,7 +45,7 @@ Partial Public Class Form44
         End Select
         Select Case CheckBox1.Checked
             Case False
-                If GetSetting(Application.ProductName, Form1.Label1.Text, "poprade", "ne") = "ne" Then  'tato podminka aby pri odkliceni nezacla znova 60 od zacatku ale od toho co zbylo! 
+                If GetSetting(Application.ProductName, Form1.Label1.Text, "poporade", "ne") = "ne" Then  'tato podminka aby pri odkliceni nezacla znova 60 od zacatku ale od toho co zbylo! 
                     Timer4.Enabled = True
                     Timer1.Enabled = True
                     Label9.Text = "1"
@@ -56,6 +56,11 @@ Partial Public Class Form44
                     Timer1.Enabled = True
                     Label9.Text = "1"
                     Label8.Text = Label5.Text
+                    TextBox1.Enabled = True
+                    TextBox1.Focus()
+                Else
+                    Timer4.Enabled = True
+                    Timer1.Enabled = True
                     TextBox1.Enabled = True
                     TextBox1.Focus()
                 End If
@@ -71,7 +76,7 @@ Partial Public Class Form44
 
     End Sub
 
-    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'uklada se po user-u ! 
         If Button1.Enabled = False Then
             If Label2.Text = "ano" Then
@@ -117,7 +122,7 @@ Partial Public Class Form44
     Private Sub Form2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
     End Sub
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' If a test has no stored length, it falls back to 60 seconds.
         If Form1.ComboBox2.Text = "Test 1" Then Label1.Text = GetSetting(Application.ProductName, Form1.Label1.Text, "test-s1-C", "60")
         If Form1.ComboBox2.Text = "Test 2" Then Label1.Text = GetSetting(Application.ProductName, Form1.Label1.Text, "test-s2-C", "60")
@@ -135,41 +140,7 @@ Partial Public Class Form44
         Label14.Text = Form1.TextBox10.Text ' prenese se cislo ktere bylo vybrano po zmene testu!!! je to prumerny cas nebo nejvice chyb
         ' The "hned" setting starts the test straight away, without the Start button.
         If GetSetting(Application.ProductName, Form1.Label1.Text, "hned", "ne") = "ano" Then
-            If GetSetting(Application.ProductName, Form1.Label1.Text, "poporade", "ne") = "ne" Then
-                Timer1.Enabled = True
-                Timer2.Enabled = True
-                Timer3.Enabled = True
-                Timer4.Enabled = True
-                Timer5.Enabled = False
-            Else
-                ' nacteni posledniho casu
-                If Form1.ComboBox2.Text = "Test 1" Then
-                    Label5.Text = GetSetting(Application.ProductName, Form1.Label1.Text, "test-s1-1", "")
-                    Label17.Text = "1"
-                End If
-                If Form1.ComboBox2.Text = "Test 2" Then
-                    Label5.Text = GetSetting(Application.ProductName, Form1.Label1.Text, "test-s2-1", "")
-                    Label17.Text = "1"
-                End If
-                If Form1.ComboBox2.Text = "Test 3" Then
-                    Label5.Text = GetSetting(Application.ProductName, Form1.Label1.Text, "test-s3-1", "")
-                    Label17.Text = "1"
-                End If
-                If Form1.ComboBox2.Text = "Test 4" Then
-                    Label5.Text = GetSetting(Application.ProductName, Form1.Label1.Text, "test-s4-1", "")
-                    Label17.Text = "1"
-                End If
-                Timer1.Enabled = True
-                Timer4.Enabled = True
-                Timer5.Enabled = False
-            End If
-            Button1.Enabled = False 'nemusi klikat na start ale tlacitko je take deaktivovano
-            Button2.Enabled = True
-            CheckBox1.Enabled = True
-            TextBox1.Enabled = True
-            TextBox1.Focus()
-            Panel7.Visible = True ' progress bar
-            Label1.Visible = True
+            Button1_Click(Button1, EventArgs.Empty)
         End If
 
         Label16.Text = Form1.WMP1.settings.volume
@@ -226,6 +197,44 @@ Partial Public Class Form44
             PictureBox1.Visible = True
             Label10.ForeColor = Color.Black
         End If
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If GetSetting(Application.ProductName, Form1.Label1.Text, "poporade", "ne") = "ne" Then
+            Timer1.Enabled = True
+            Timer2.Enabled = True
+            Timer3.Enabled = True
+            Timer4.Enabled = True
+            Timer5.Enabled = False
+        Else
+            ' nacteni posledniho casu
+            If Form1.ComboBox2.Text = "Test 1" Then
+                Label5.Text = GetSetting(Application.ProductName, Form1.Label1.Text, "test-s1-1", "")
+                Label17.Text = "1"
+            End If
+            If Form1.ComboBox2.Text = "Test 2" Then
+                Label5.Text = GetSetting(Application.ProductName, Form1.Label1.Text, "test-s2-1", "")
+                Label17.Text = "1"
+            End If
+            If Form1.ComboBox2.Text = "Test 3" Then
+                Label5.Text = GetSetting(Application.ProductName, Form1.Label1.Text, "test-s3-1", "")
+                Label17.Text = "1"
+            End If
+            If Form1.ComboBox2.Text = "Test 4" Then
+                Label5.Text = GetSetting(Application.ProductName, Form1.Label1.Text, "test-s4-1", "")
+                Label17.Text = "1"
+            End If
+            Timer1.Enabled = True
+            Timer4.Enabled = True
+            Timer5.Enabled = False
+        End If
+        Button1.Enabled = False 'nemusi klikat na start ale tlacitko je take deaktivovano
+        Button2.Enabled = True
+        CheckBox1.Enabled = True
+        TextBox1.Enabled = True
+        TextBox1.Focus()
+        Panel7.Visible = True ' progress bar
+        Label1.Visible = True
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -9,7 +9,7 @@ Partial Public Class Form44
     ''' switched off only inside a branch that matched, so a tick where nothing matches changes
     ''' nothing and leaves the timer running.
     ''' </summary>
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         ' The selected test is matched by its exact text. Only "Test 1" to "Test 4" lead to a
         ' lookup. Any other text, including an empty selection, matches none of the four blocks
         ' and leaves Timer2 running. The four blocks are separate If statements rather than

@@ -329,7 +329,7 @@ Partial Public Class Form47
         Else
             ' This covers only values that converted to a number but fall outside the range. Text
             ' that will not convert shows the same message from poinerr.
-            MsgBox("Doba testování musí být zadaná v rozmezí od 0 do 84 sekund.", MsgBoxStyle.Critical)
+            MsgBox("Doba testování musí být zadaná v rozmezí od 1 do 84 sekund.", MsgBoxStyle.Critical)
             Exit Sub
         End If
         ' This Exit Sub keeps the success path from running on into poinerr and showing an error
@@ -339,7 +339,7 @@ Partial Public Class Form47
 poinerr:
         ' The text matches the range message at the Else above, so the user sees one message for
         ' bad time input whether it failed the range check or the conversion.
-        MsgBox("Doba testování musí být zadaná v rozmezí od 0 do 84 sekund.", MsgBoxStyle.Critical)
+        MsgBox("Doba testování musí být zadaná v rozmezí od 1 do 84 sekund.", MsgBoxStyle.Critical)
         Exit Sub
     End Sub
 

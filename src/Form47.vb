@@ -172,4 +172,9 @@ Partial Public Class Form47
         TextBox65.ForeColor = Color.FromName(Form1.RTF4.Lines(9))
 
     End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form1.ComboBox1.Text = ComboBox1.Text
+        Me.Close()
+    End Sub
 End Class

@@ -12,7 +12,7 @@ Partial Public Class Form48
 #Region "Button1"
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Only the exact value "ne" runs the normal sequence. A missing key also counts as "ne",
         ' so a stored test runs only when "poporade" holds another value. The section is whatever
         ' Form1.Label1 shows.
@@ -62,12 +62,36 @@ Partial Public Class Form48
 #End Region
 
 
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click
 
     End Sub
 
-    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
 
+    End Sub
+
+    ''' <summary>
+    ''' Polls every 10 ms: a typed entry equal to the shown one scores, and Timer2 shows the next.
+    ''' In the in-order mode ("poporade") the next is the entry after Label17, 64 wrapping to 1.
+    ''' </summary>
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
+        If TextBox1.Text = Label5.Text And TextBox1.Text <> "" Then
+            If GetSetting(Application.ProductName, Form1.Label1.Text, "zvuk", "ne") = "ano" Then
+                WMP1.Ctlcontrols.play()
+            End If
+            Label7.Text = Label7.Text + 1
+            TextBox1.Text = ""
+            Timer2.Enabled = True
+            If GetSetting(Application.ProductName, Form1.Label1.Text, "poporade", "ne") = "ano" Then
+                Label17.Text = Label17.Text + 1
+                If Label17.Text = "65" Then Label17.Text = "1"
+                Label3.Text = Label17.Text
+            ElseIf Label9.Text <> "0" Then
+                Timer1.Enabled = True
+                Timer3.Enabled = True
+                Timer5.Enabled = True
+            End If
+        End If
     End Sub
 
 End Class

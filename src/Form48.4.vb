@@ -10,7 +10,7 @@ Partial Public Class Form48
 	''' and leaves the timer enabled, so the same checks repeat on every later tick until the inputs
 	''' match.
 	''' </summary>
-	Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
 		' The test name is compared as whole text against "Test 1" to "Test 4". Any other
 		' selection, including an empty one, falls through all four blocks: no answer is loaded
 		' and the timer is not stopped. The four blocks are separate If statements rather than

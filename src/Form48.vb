@@ -95,7 +95,7 @@ Partial Public Class Form48
             CheckBox1.Enabled = False
             PauzaToolStripMenuItem.ShortcutKeys = Nothing
             Button2.Enabled = False
-            Form49.RichTextBox1.Text = "Druh testu: Písmena - uživatelsky definovaná konfigurace; počet napsaných slov: " & Label7.Text & " ; Tento soubor byl vytvořen aplikací Písmenka 2007 Pro."
+            Form49.RichTextBox1.Text = "Druh testu: Písmena - uživatelsky definovaná konfigurace; počet napsaných písmen: " & Label7.Text & " ; Tento soubor byl vytvořen aplikací Písmenka 2007 Pro."
             PauzaToolStripMenuItem.ShortcutKeys = Nothing
         End If
     End Sub

@@ -36,8 +36,8 @@ Public Class Form50
 
             End If
         End If
-        Form1.Button7.Enabled = True
-        Form1.Button6.Enabled = True
+        Form1.Button8.Enabled = True
+        Form1.Button9.Enabled = True
         Form1.ComboBox1.Enabled = True
 
         Me.Close()

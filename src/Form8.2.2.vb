@@ -1,9 +1,6 @@
 Partial Public Class Form8
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
 
     ''' <summary>
     ''' Fills every control from the settings section named by Form1.Label1.Text, so each value is

@@ -1,44 +1,6 @@
 Partial Public Class Form8
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
-    Friend WithEvents Button8 As System.Windows.Forms.Button
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
-    Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents File1 As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents WMP1 As AxWMPLib.AxWindowsMediaPlayer
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents TrackBar2 As System.Windows.Forms.TrackBar
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Timer2 As System.Windows.Forms.Timer
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents CheckedListBox1 As System.Windows.Forms.CheckedListBox
-    Friend WithEvents Label38 As System.Windows.Forms.Label
-    Friend WithEvents Label37 As System.Windows.Forms.Label
-    Friend WithEvents Label36 As System.Windows.Forms.Label
-    Friend WithEvents Label35 As System.Windows.Forms.Label
-    Friend WithEvents Label34 As System.Windows.Forms.Label
-    Friend WithEvents Label33 As System.Windows.Forms.Label
-    Friend WithEvents Label32 As System.Windows.Forms.Label
-    Friend WithEvents Label31 As System.Windows.Forms.Label
-    Friend WithEvents Label30 As System.Windows.Forms.Label
-    Friend WithEvents Label29 As System.Windows.Forms.Label
-    Friend WithEvents Label28 As System.Windows.Forms.Label
-    Friend WithEvents Label27 As System.Windows.Forms.Label
-    Friend WithEvents Label26 As System.Windows.Forms.Label
-    Friend WithEvents Label25 As System.Windows.Forms.Label
-    Friend WithEvents Label24 As System.Windows.Forms.Label
-    Friend WithEvents Label23 As System.Windows.Forms.Label
-    Friend WithEvents Label39 As System.Windows.Forms.Label
-    Friend WithEvents Label40 As System.Windows.Forms.Label
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Resumes the main window's player on close unless MenuNeprehravat is checked.
@@ -294,39 +256,6 @@ Partial Public Class Form8
     End Sub
 
 
-    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' This runs on every tick to keep the custom-file controls in step. Button4 is enabled
-        ' only when RadioButton4 is checked and a path is present.
-        If RadioButton4.Checked = True Then
-            If TextBox1.Text <> "" Then
-                Button4.Enabled = True
-                Button8.Enabled = True
-            Else
-                Button8.Enabled = True
-            End If
-        Else
-            Button4.Enabled = False
-            Button8.Enabled = False
-        End If
-        ' With no selection SelectedItem is Nothing, which VB compares equal to "". So the
-        ' shortcut box stays disabled until an action is picked.
-        If CheckedListBox1.SelectedItem = "" Then
-            ComboBox1.Enabled = False
-        Else
-            ComboBox1.Enabled = True
-        End If
-        ' With no list item selected, SelectedIndex is -1 and SetItemChecked would throw. This
-        ' lets the tick carry on instead.
-        On Error Resume Next
-        ' "Žádná zkratka" means no shortcut, so the item's check mark is cleared. Any other choice
-        ' checks it. The check mark always mirrors whether a shortcut is assigned.
-        If ComboBox1.Text = "Žádná zkratka" Then
-            CheckedListBox1.SetItemChecked(CheckedListBox1.SelectedIndex, False)
-
-        Else
-            CheckedListBox1.SetItemChecked(CheckedListBox1.SelectedIndex, True)
-        End If
-    End Sub
 
     Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The Media Player volume runs from 0 to 100, so TrackBar2's range should stay inside

@@ -275,6 +275,40 @@ Partial Public Class Form8
         End If
     End Sub
 
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
+        ' This runs on every tick to keep the custom-file controls in step. Button4 is enabled
+        ' only when RadioButton4 is checked and a path is present.
+        If RadioButton4.Checked = True Then
+            If TextBox1.Text <> "" Then
+                Button4.Enabled = True
+                Button8.Enabled = True
+            Else
+                Button8.Enabled = True
+            End If
+        Else
+            Button4.Enabled = False
+            Button8.Enabled = False
+        End If
+        ' With no selection SelectedItem is Nothing, which VB compares equal to "". So the
+        ' shortcut box stays disabled until an action is picked.
+        If CheckedListBox1.SelectedItem = "" Then
+            ComboBox1.Enabled = False
+        Else
+            ComboBox1.Enabled = True
+        End If
+        ' With no list item selected, SelectedIndex is -1 and SetItemChecked would throw. This
+        ' lets the tick carry on instead.
+        On Error Resume Next
+        ' "Žádná zkratka" means no shortcut, so the item's check mark is cleared. Any other choice
+        ' checks it. The check mark always mirrors whether a shortcut is assigned.
+        If ComboBox1.Text = "Žádná zkratka" Then
+            CheckedListBox1.SetItemChecked(CheckedListBox1.SelectedIndex, False)
+
+        Else
+            CheckedListBox1.SetItemChecked(CheckedListBox1.SelectedIndex, True)
+        End If
+    End Sub
+
     Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar2.Scroll
         ' WMP volume accepts 0 to 100, so TrackBar2's range has to stay inside those bounds to
         ' match what is heard.

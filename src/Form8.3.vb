@@ -1,31 +1,6 @@
 Partial Public Class Form8
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
-    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
-    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
-    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
-    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
-    Friend WithEvents CheckBox12 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox13 As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox14 As System.Windows.Forms.CheckBox
-    Friend WithEvents RadioButton9 As System.Windows.Forms.RadioButton
-    Friend WithEvents Button7 As System.Windows.Forms.Button
-    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
-    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
-    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
-    Friend WithEvents Open1 As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents RTF1 As System.Windows.Forms.RichTextBox
-    Friend WithEvents Label48 As System.Windows.Forms.Label
 
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Button3.Enabled = True
@@ -100,10 +75,6 @@ Partial Public Class Form8
         CheckedListBox1.SetItemChecked(14, False)
         Label38.Text = "Žádná zkratka"
         CheckedListBox1.SetItemChecked(15, False)
-        ' RadioButton9 is checked before the list index is set so that its handler has enabled
-        ' ListBox1.
-        RadioButton9.Checked = True
-        ListBox1.SelectedIndex = 0 'vyber vychoziho skinu
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
@@ -123,108 +94,4 @@ Partial Public Class Form8
         Button3.Enabled = True
     End Sub
 
-    Private Sub ListView3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-    End Sub
-
-    Private Sub RadioButton9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' RadioButton9 and RadioButton11 clear each other here, so only one skin source is
-        ' selected and only its control (list or browse button) is enabled.
-        If RadioButton9.Checked = True Then
-            RadioButton11.Checked = False
-            ListBox1.Enabled = True
-            Button7.Enabled = False
-            ' In VB an unselected item (Nothing) compares equal to "", so an empty selection falls
-            ' back to the default skin and the preview has an index to show.
-            If ListBox1.SelectedItem = "" Then ListBox1.SelectedItem = "Klasický (výchozí)"
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' Save is enabled when the radio button loses focus, not when its state changes.
-    ''' </summary>
-    Private Sub RadioButton9_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Button3.Enabled = True
-    End Sub
-
-    Private Sub RadioButton11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If RadioButton11.Checked = True Then
-            RadioButton9.Checked = False
-            ListBox1.Enabled = False
-            Button7.Enabled = True
-            ' RTF1.Lines(3) relies on RTF1 still holding the skin file last loaded through
-            ' Button7; with no file chosen the error image is shown instead.
-            If TextBox2.Text = "" Then PictureBox8.ImageLocation = Application.StartupPath & "\chyba2.png" Else PictureBox8.ImageLocation = RTF1.Lines(3)
-        End If
-    End Sub
-
-    Private Sub RadioButton11_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Button3.Enabled = True
-    End Sub
-
-    Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Button3.Enabled = True
-        ' Any runtime error from the dialog or from LoadFile jumps to L1, so every failure ends in
-        ' the same "not a skin" message.
-        On Error GoTo L1
-        Open1.ShowDialog() 'otevre dialogove okno pro vybrani souboru
-        ' RichTextBox.LoadFile with only a path expects RTF content; a file in another format
-        ' raises an error and goes to L1.
-        RTF1.LoadFile(Open1.FileName)
-        If RTF1.Lines.Length = 0 Then GoTo L1 'pokud se obsah souboru nenacte, je pocet radku nulovy -> bude vyskocena chybova hlaska
-        ' A skin file is accepted only when its first line is exactly this header and it has
-        ' exactly 19 lines; anything else falls through to the error message at L1.
-        If RTF1.Lines(0) = "Písmenka 2007 Pro - soubor skinu aplikace" And RTF1.Lines.Length = 19 Then
-            TextBox2.Text = Open1.FileName
-            Label48.Text = RTF1.Lines(2)
-            PictureBox8.ImageLocation = RTF1.Lines(3)
-            If Open1.FileName = "" Then
-                Label48.Text = ""
-                PictureBox8.ImageLocation = Application.StartupPath & "\chyba2.png"
-            End If
-            ' The built-in list is reset to the default entry while a custom skin is chosen, since
-            ' the list stays disabled in that mode.
-            ListBox1.SelectedItem = "Klasický (výchozí)"
-            Exit Sub
-        End If
-L1:     MsgBox("Soubor, který jste vybrali, není skinem aplikace Písmenka.", vbCritical)
-    End Sub
-
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Form51.Show()
-    End Sub
-
-    Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Form51.Show()
-    End Sub
-
-    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-    End Sub
-
-    ''' <summary>
-    ''' The preview is polled on each tick and only for built-in skins; indices 0 to 4 follow the
-    ''' order of ListBox1 items, and any other index leaves the picture unchanged.
-    ''' </summary>
-    Private Sub Timer4_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If RadioButton9.Checked = True Then 'zmena nahledu skinu
-            If ListBox1.SelectedIndex = 0 Then PictureBox8.ImageLocation = Application.StartupPath & "\skin_vychozi.png"
-            If ListBox1.SelectedIndex = 1 Then PictureBox8.ImageLocation = Application.StartupPath & "\skin_modry.png"
-            If ListBox1.SelectedIndex = 2 Then PictureBox8.ImageLocation = Application.StartupPath & "\skin_cerveny.png"
-            If ListBox1.SelectedIndex = 3 Then PictureBox8.ImageLocation = Application.StartupPath & "\skin_zeleny.png"
-            If ListBox1.SelectedIndex = 4 Then PictureBox8.ImageLocation = Application.StartupPath & "\skin_zluty.png"
-        End If
-    End Sub
-
-    Private Sub TabPage5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-    End Sub
-
-    Private Sub TabPage5_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' The flag is read from the per-user settings under Form1.Label1.Text with "ne" as the
-        ' default when absent, so the notice appears until "ano" is stored for that section.
-        If GetSetting(Application.ProductName, Form1.Label1.Text, "skin_hlaska", "ne") = "ne" Then
-            MsgBox("Změny provedené v záložce Skiny se projeví až po restartování aplikace.", vbOKOnly + vbInformation)
-            SaveSetting(Application.ProductName, Form1.Label1.Text, "skin_hlaska", "ano")
-        End If
-    End Sub
 End Class

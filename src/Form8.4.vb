@@ -5,7 +5,7 @@ Partial Public Class Form8
     ''' For radio buttons this fires on both the newly checked and the unchecked button, so either
     ''' side of a switch enables save.
     ''' </summary>
-    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
+    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged, RadioButton7.CheckedChanged
         Button3.Enabled = True
     End Sub
 
@@ -92,6 +92,10 @@ Partial Public Class Form8
         CheckedListBox1.SetItemChecked(14, False)
         Label38.Text = "Žádná zkratka"
         CheckedListBox1.SetItemChecked(15, False)
+        ' RadioButton9 is checked before the list index is set so that its handler has enabled
+        ' ListBox1.
+        RadioButton9.Checked = True
+        ListBox1.SelectedIndex = 0 'vyber vychoziho skinu
 
     End Sub
 
@@ -114,5 +118,111 @@ Partial Public Class Form8
     Private Sub CheckBox14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox14.CheckedChanged
         Button3.Enabled = True
     End Sub
+    Private Sub ListView3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub RadioButton9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton9.CheckedChanged
+        ' RadioButton9 and RadioButton11 clear each other here, so only one skin source is
+        ' selected and only its control (list or browse button) is enabled.
+        If RadioButton9.Checked = True Then
+            RadioButton11.Checked = False
+            ListBox1.Enabled = True
+            Button7.Enabled = False
+            ' In VB an unselected item (Nothing) compares equal to "", so an empty selection falls
+            ' back to the default skin and the preview has an index to show.
+            If ListBox1.SelectedItem = "" Then ListBox1.SelectedItem = "Klasický (výchozí)"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Save is enabled when the radio button loses focus, not when its state changes, and when a
+    ''' skin in the list is clicked.
+    ''' </summary>
+    Private Sub RadioButton9_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton9.LostFocus, ListBox1.Click
+        Button3.Enabled = True
+    End Sub
+
+    Private Sub RadioButton11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.CheckedChanged
+        If RadioButton11.Checked = True Then
+            RadioButton9.Checked = False
+            ListBox1.Enabled = False
+            Button7.Enabled = True
+            ' RTF1.Lines(3) relies on RTF1 still holding the skin file last loaded through
+            ' Button7; with no file chosen the error image is shown instead.
+            If TextBox2.Text = "" Then PictureBox8.ImageLocation = Application.StartupPath & "\chyba2.png" Else PictureBox8.ImageLocation = RTF1.Lines(3)
+        End If
+    End Sub
+
+    Private Sub RadioButton11_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.LostFocus
+        Button3.Enabled = True
+    End Sub
+
+    Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Button3.Enabled = True
+        ' Any runtime error from the dialog or from LoadFile jumps to L1, so every failure ends in
+        ' the same "not a skin" message.
+        On Error GoTo L1
+        If Open1.ShowDialog() = DialogResult.Cancel Then Exit Sub 'otevre dialogove okno pro vybrani souboru
+        ' RichTextBox.LoadFile with only a path expects RTF content; a file in another format
+        ' raises an error and goes to L1.
+        RTF1.LoadFile(Open1.FileName)
+        If RTF1.Lines.Length = 0 Then GoTo L1 'pokud se obsah souboru nenacte, je pocet radku nulovy -> bude vyskocena chybova hlaska
+        ' A skin file is accepted only when its first line is exactly this header and it has
+        ' exactly 19 lines; anything else falls through to the error message at L1.
+        If RTF1.Lines(0) = "Písmenka 2007 Pro - soubor skinu aplikace" And RTF1.Lines.Length = 19 Then
+            TextBox2.Text = Open1.FileName
+            Label48.Text = RTF1.Lines(2)
+            PictureBox8.ImageLocation = RTF1.Lines(3)
+            If Open1.FileName = "" Then
+                Label48.Text = ""
+                PictureBox8.ImageLocation = Application.StartupPath & "\chyba2.png"
+            End If
+            ' The built-in list is reset to the default entry while a custom skin is chosen, since
+            ' the list stays disabled in that mode.
+            ListBox1.SelectedItem = "Klasický (výchozí)"
+            Exit Sub
+        End If
+L1:     MsgBox("Soubor, který jste vybrali, není skinem aplikace Písmenka.", vbCritical)
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        Form51.Show()
+    End Sub
+
+    Private Sub Button9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Form51.Show()
+    End Sub
+
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    ''' <summary>
+    ''' The preview is polled on each tick and only for built-in skins; indices 0 to 4 follow the
+    ''' order of ListBox1 items, and any other index leaves the picture unchanged.
+    ''' </summary>
+    Private Sub Timer4_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
+        If RadioButton9.Checked = True Then 'zmena nahledu skinu
+            If ListBox1.SelectedIndex = 0 Then PictureBox8.ImageLocation = Application.StartupPath & "\skin_vychozi.png"
+            If ListBox1.SelectedIndex = 1 Then PictureBox8.ImageLocation = Application.StartupPath & "\skin_modry.png"
+            If ListBox1.SelectedIndex = 2 Then PictureBox8.ImageLocation = Application.StartupPath & "\skin_cerveny.png"
+            If ListBox1.SelectedIndex = 3 Then PictureBox8.ImageLocation = Application.StartupPath & "\skin_zeleny.png"
+            If ListBox1.SelectedIndex = 4 Then PictureBox8.ImageLocation = Application.StartupPath & "\skin_zluty.png"
+        End If
+    End Sub
+
+    Private Sub TabPage5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub TabPage5_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage5.Enter
+        ' The flag is read from the per-user settings under Form1.Label1.Text with "ne" as the
+        ' default when absent, so the notice appears until "ano" is stored for that section.
+        If GetSetting(Application.ProductName, Form1.Label1.Text, "skin_hlaska", "ne") = "ne" Then
+            MsgBox("Změny provedené v záložce Skiny se projeví až po restartování aplikace.", vbOKOnly + vbInformation)
+            SaveSetting(Application.ProductName, Form1.Label1.Text, "skin_hlaska", "ano")
+        End If
+    End Sub
+
 
 End Class

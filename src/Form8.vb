@@ -1,7 +1,7 @@
 Partial Class Form8
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Open1.InitialDirectory = Application.StartupPath 'Inicializace vychoziho adresare pouzivaneho v dialogu Open
         ' Any stored value other than "preddef" is treated as a custom skin file.
