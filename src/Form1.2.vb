@@ -168,6 +168,8 @@ Partial Public Class Form1
         Else
             MenuNeprehravat_Click(Nothing, Nothing)
         End If
+        If GetSetting(Application.ProductName, Label1.Text, "viteze", "ano") = "ano" Then Form9.Show()
+        If GetSetting(Application.ProductName, Label1.Text, "aktualizace", "ano") = "ano" Then Form10.Show()
         ' The chosen skin's colour table goes into RTF4, where the other forms read it. The classic
         ' skin keeps the designer colours; a built-in one is StartupPath\skin_<colour>.psk (e.g.
         ' "Modrý" is skin_modry.psk). A missing or unreadable file leaves RTF4 empty.

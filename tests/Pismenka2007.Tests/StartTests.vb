@@ -1,7 +1,10 @@
 Public Class StartTests
     <Fact>
-    Public Sub TheLoginWindowIsTheMainForm()
-        Dim login As Form3 = Global.Pismenka2007.My.MyProject.Forms.Form3
-        Assert.Equal("Přihlásit", login.Button1.Text)
+    Public Sub LoggingInOpensTheMainWindowForTheAccount()
+        Dim main = LogIn("start")
+        Assert.True(main.Visible)
+        Assert.False(Forms.Form3.Visible)
+        Assert.Equal("start", main.Label1.Text)
+        main.Close()
     End Sub
 End Class

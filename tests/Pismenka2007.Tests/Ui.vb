@@ -1,5 +1,37 @@
-''' <summary>Drives the program's forms as a user would: fires timers, pumps messages, answers message boxes.</summary>
+''' <summary>Drives the program's forms as a user would: logs in, fires timers, answers message boxes.</summary>
 Module Ui
+    ''' <summary>The program's default form instances (its My.Forms).</summary>
+    ReadOnly Property Forms As Global.Pismenka2007.My.MyProject.MyForms
+        Get
+            Return Global.Pismenka2007.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Creates an account through the login window's "Vytvořit nový..." dialog and logs in to it with the
+    ''' password "heslo"; returns the main window. The start dialogs (Víte že..., updates) are turned off first.
+    ''' </summary>
+    Function LogIn(ByVal account As String) As Form1
+        Forms.Form3.Show()
+        Forms.Form3.Button2.PerformClick()
+        Forms.Form4.TextBox1.Text = account
+        Forms.Form4.TextBox2.Text = "heslo"
+        Forms.Form4.TextBox3.Text = "heslo"
+        Forms.Form4.Button1.PerformClick()
+        SaveSetting(Application.ProductName, account, "viteze", "ne")
+        SaveSetting(Application.ProductName, account, "aktualizace", "ne")
+        Return LogInAgain(account)
+    End Function
+
+    ''' <summary>Logs in to an existing account with the password "heslo" through the login window.</summary>
+    Function LogInAgain(ByVal account As String) As Form1
+        Forms.Form3.Show()
+        Forms.Form3.ListBox1.SelectedItem = account
+        Forms.Form3.TextBox1.Text = "heslo"
+        Forms.Form3.Button1.PerformClick()
+        Return Forms.Form1
+    End Function
+
     ''' <summary>Raises a timer's Tick, so the handlers joined to it run once.</summary>
     Sub Tick(ByVal t As Timer)
         GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(t, {EventArgs.Empty})
