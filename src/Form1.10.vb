@@ -125,9 +125,9 @@ Partial Public Class Form1
         RTF2.Text = Replace(RTF2.Text, Chr(13), vbCrLf)
         File1.FileName = "pismenkaconfig_" & Label1.Text
         If File1.ShowDialog() = DialogResult.OK Then
-            ' SaveFile with only a path writes rich text format. If the dialog is cancelled,
-            ' nothing is written, but RTF2 keeps the built text.
-            RTF2.SaveFile(File1.FileName)
+            ' Saved as rich text whatever the file's extension (Mono writes plain text for a path
+            ' without .rtf). If the dialog is cancelled, nothing is written, but RTF2 keeps the built text.
+            RTF2.SaveFile(File1.FileName, RichTextBoxStreamType.RichText)
         End If
     End Sub
 End Class

@@ -8,6 +8,12 @@ Module Ui
     End Property
 
     ''' <summary>
+    ''' The registry root of the program's settings: its Application.ProductName (in a test, Application.ProductName
+    ''' names the calling assembly).
+    ''' </summary>
+    Public Const ProductName As String = "Pismenka2007"
+
+    ''' <summary>
     ''' Creates an account through the login window's "Vytvořit nový..." dialog and logs in to it with the
     ''' password "heslo"; returns the main window. The start dialogs (Víte že..., updates) are turned off first.
     ''' </summary>
@@ -18,8 +24,8 @@ Module Ui
         Forms.Form4.TextBox2.Text = "heslo"
         Forms.Form4.TextBox3.Text = "heslo"
         Forms.Form4.Button1.PerformClick()
-        SaveSetting(Application.ProductName, account, "viteze", "ne")
-        SaveSetting(Application.ProductName, account, "aktualizace", "ne")
+        SaveSetting(ProductName, account, "viteze", "ne")
+        SaveSetting(ProductName, account, "aktualizace", "ne")
         Return LogInAgain(account)
     End Function
 
