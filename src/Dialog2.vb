@@ -39,7 +39,7 @@ Public Class Dialog2
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Me.ClientSize = New Size(420, 330)
+        Me.ClientSize = New Size(Me.ClientSize.Width, Button5.Bottom + 11)
         Button2.Enabled = False
     End Sub
 

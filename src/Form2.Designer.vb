@@ -204,6 +204,13 @@ Partial Class Form2
         Me.Label9.Text = "0"
         Me.Label9.Visible = False
         '
+        'PauzaToolStripMenuItem
+        '
+        Me.PauzaToolStripMenuItem.Name = "PauzaToolStripMenuItem"
+        Me.PauzaToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
+        Me.PauzaToolStripMenuItem.Size = New System.Drawing.Size(48, 20)
+        Me.PauzaToolStripMenuItem.Text = "Pauza"
+        '
         'MenuStrip1
         '
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PauzaToolStripMenuItem})
@@ -213,13 +220,6 @@ Partial Class Form2
         Me.MenuStrip1.TabIndex = 14
         Me.MenuStrip1.Text = "MenuStrip1"
         Me.MenuStrip1.Visible = False
-        '
-        'PauzaToolStripMenuItem
-        '
-        Me.PauzaToolStripMenuItem.Name = "PauzaToolStripMenuItem"
-        Me.PauzaToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
-        Me.PauzaToolStripMenuItem.Size = New System.Drawing.Size(48, 20)
-        Me.PauzaToolStripMenuItem.Text = "Pauza"
         '
         'Panel1
         '
@@ -430,20 +430,20 @@ Partial Class Form2
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.AntiqueWhite
         Me.ClientSize = New System.Drawing.Size(524, 178)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Panel7)
         Me.Controls.Add(Me.Panel4)
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Panel5)
         Me.Controls.Add(Me.Label8)
-        Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.Panel5)
         Me.Controls.Add(Me.MenuStrip1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MainMenuStrip = Me.MenuStrip1

@@ -164,6 +164,13 @@ Partial Class Form39
         Me.Panel7.UseCompatibleStateImageBehavior = False
         Me.Panel7.Visible = False
         '
+        'PauzaToolStripMenuItem
+        '
+        Me.PauzaToolStripMenuItem.Name = "PauzaToolStripMenuItem"
+        Me.PauzaToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
+        Me.PauzaToolStripMenuItem.Size = New System.Drawing.Size(48, 20)
+        Me.PauzaToolStripMenuItem.Text = "Pauza"
+        '
         'MenuStrip1
         '
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PauzaToolStripMenuItem})
@@ -173,13 +180,6 @@ Partial Class Form39
         Me.MenuStrip1.TabIndex = 59
         Me.MenuStrip1.Text = "MenuStrip1"
         Me.MenuStrip1.Visible = False
-        '
-        'PauzaToolStripMenuItem
-        '
-        Me.PauzaToolStripMenuItem.Name = "PauzaToolStripMenuItem"
-        Me.PauzaToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
-        Me.PauzaToolStripMenuItem.Size = New System.Drawing.Size(48, 20)
-        Me.PauzaToolStripMenuItem.Text = "Pauza"
         '
         'Button1
         '

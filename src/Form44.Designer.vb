@@ -336,6 +336,13 @@ Partial Class Form44
         Me.Label14.TabIndex = 3
         Me.Label14.Text = "0"
         '
+        'PauzaToolStripMenuItem
+        '
+        Me.PauzaToolStripMenuItem.Name = "PauzaToolStripMenuItem"
+        Me.PauzaToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
+        Me.PauzaToolStripMenuItem.Size = New System.Drawing.Size(48, 20)
+        Me.PauzaToolStripMenuItem.Text = "Pauza"
+        '
         'MenuStrip1
         '
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PauzaToolStripMenuItem})
@@ -345,13 +352,6 @@ Partial Class Form44
         Me.MenuStrip1.TabIndex = 12
         Me.MenuStrip1.Text = "MenuStrip1"
         Me.MenuStrip1.Visible = False
-        '
-        'PauzaToolStripMenuItem
-        '
-        Me.PauzaToolStripMenuItem.Name = "PauzaToolStripMenuItem"
-        Me.PauzaToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
-        Me.PauzaToolStripMenuItem.Size = New System.Drawing.Size(48, 20)
-        Me.PauzaToolStripMenuItem.Text = "Pauza"
         '
         'Timer1
         '
