@@ -2,8 +2,6 @@ Partial Public Class Form8
     Inherits System.Windows.Forms.Form
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Closing the dialog resumes playback in Form1 unless Form1.MenuNeprehravat is checked.
-        If Form1.MenuNeprehravat.Checked = False Then Form1.WMP1.Ctlcontrols.play()
         Me.Close()
     End Sub
 

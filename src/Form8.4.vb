@@ -44,9 +44,11 @@ Partial Public Class Form8
 
         ' TrackBar.Value throws ArgumentOutOfRangeException if 50 lies outside Minimum to Maximum.
         TrackBar1.Value = 50
+        Label39.Text = "50"
         RadioButton1.Checked = True
 
         TrackBar2.Value = 50
+        Label40.Text = "50"
 
         CheckBox12.Checked = False
         CheckBox13.Checked = False

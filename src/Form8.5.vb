@@ -49,6 +49,8 @@ Partial Public Class Form8
         ' tabs are later removed.
         SaveSetting(Application.ProductName, Form1.Label1.Text, _
           "zalozka", TabControl1.SelectedIndex)
+        ' Closing the dialog resumes playback in Form1 unless Form1.MenuNeprehravat is checked.
+        If Form1.MenuNeprehravat.Checked = False Then Form1.WMP1.Ctlcontrols.play()
     End Sub
 
     ''' <summary>
@@ -122,7 +124,7 @@ Partial Public Class Form8
     End Sub
 
     ''' <summary>
-    ''' OK: saves, then closes as Button1 does (which resumes the main window's music).
+    ''' OK: saves, then closes as Button1 does (closing resumes the main window's music).
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Button3_Click(sender, e)

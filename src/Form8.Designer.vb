@@ -569,9 +569,9 @@ Partial Class Form8
         'Button5
         '
         Me.Button5.Enabled = False
-        Me.Button5.Location = New System.Drawing.Point(298, 40)
+        Me.Button5.Location = New System.Drawing.Point(278, 40)
         Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(110, 25)
+        Me.Button5.Size = New System.Drawing.Size(130, 25)
         Me.Button5.Text = "Přehrát hudbu"
         '
         'RadioButton4
@@ -593,11 +593,11 @@ Partial Class Form8
         '
         Me.TextBox1.Location = New System.Drawing.Point(80, 95)
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(128, 20)
+        Me.TextBox1.Size = New System.Drawing.Size(108, 20)
         '
         'Button8
         '
-        Me.Button8.Location = New System.Drawing.Point(212, 93)
+        Me.Button8.Location = New System.Drawing.Point(192, 93)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(82, 25)
         Me.Button8.Text = "Procházet..."
@@ -605,9 +605,9 @@ Partial Class Form8
         'Button4
         '
         Me.Button4.Enabled = False
-        Me.Button4.Location = New System.Drawing.Point(298, 93)
+        Me.Button4.Location = New System.Drawing.Point(278, 93)
         Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(110, 25)
+        Me.Button4.Size = New System.Drawing.Size(130, 25)
         Me.Button4.Text = "Přehrát hudbu"
         '
         'Label19

@@ -1,5 +1,5 @@
 Public Class DialogTests
-    ' One account serves every test but the start-dialog one; the first test to run creates it.
+    ' One account serves every test; the first test to run creates it.
     Private Function Prihlasit() As Form1
         Forms.Form3.Show()
         If Forms.Form3.ListBox1.Items.Contains("dialogy") Then Return LogInAgain("dialogy")
@@ -59,13 +59,15 @@ Public Class DialogTests
 
     <Fact>
     Public Sub TheStartDialogsOpenAtLoginWhenTheSettingsSaySo()
-        LogIn("dialogy-start").OdhlásitSeToolStripMenuItem.PerformClick()
-        SaveSetting(ProductName, "dialogy-start", "viteze", "ano")
-        SaveSetting(ProductName, "dialogy-start", "aktualizace", "ano")
-        Dim main = LogInAgain("dialogy-start")
+        Prihlasit().OdhlásitSeToolStripMenuItem.PerformClick()
+        SaveSetting(ProductName, "dialogy", "viteze", "ano")
+        SaveSetting(ProductName, "dialogy", "aktualizace", "ano")
+        Dim main = LogInAgain("dialogy")
         Assert.True(Forms.Form9.Visible)
         Assert.True(Forms.Form10.Visible)
         Assert.True(Forms.Form16.Visible)
+        SaveSetting(ProductName, "dialogy", "viteze", "ne")
+        SaveSetting(ProductName, "dialogy", "aktualizace", "ne")
         main.Close()
     End Sub
 
