@@ -1,68 +1,40 @@
+''' <summary>
+''' Letter test, středně těžká konfigurace (the medium one): Form39's test with its own letter table. Its best and
+''' history go to Form1.TextBox18/TextBox17, its result dialog is Form34 and its stop dialog Form35.
+''' </summary>
 Public Class Form33
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Inherits Form39
 
-
-        ' Label1 holds the remaining seconds as text. VB converts it to a number, subtracts one
-        ' and stores it back, so "60" becomes "59". Timer1 ticks every 1000 ms, so the test lasts
-        ' sixty ticks.
-        Label1.Text = Label1.Text - "1"
-        ' Panel7 starts 60 pixels high, so it loses one pixel per second and reaches zero together
-        ' with the countdown.
-        Panel7.Height = Panel7.Height - 1
-        If Label1.Text = "0" Then
-            ' Setting Label2 to "ne" makes the FormClosing handler skip its save, so a finished
-            ' test is not stored a second time when Me.Close runs below.
-            Label2.Text = "ne"
-
-
-            ' Settings are read from the section named by Form1.Label1.Text. A missing key counts
-            ' as "ano", so by default the result goes to Form34 instead of being saved here.
-            If GetSetting(Application.ProductName, Form1.Label1.Text, "konectestu", "ano") = "ano" Then
-                Form34.Show()
-
-            ElseIf GetSetting(Application.ProductName, Form1.Label1.Text, "vysledky", "ano") = "ano" Then
-
-                ' Val yields 0 for empty or non-numeric text, so an empty best score is replaced
-                ' by any count above zero.
-                If Val(Label7.Text) > Val(Form1.TextBox18.Text) Then Form1.TextBox18.Text = Label7.Text
-                ' New results are put in front of the history. A count of 15 with history "12, 9"
-                ' gives "15, 12, 9", and an empty history becomes just "15".
-                If Form1.TextBox17.Text <> "" Then Form1.TextBox17.Text = Label7.Text + ", " + Form1.TextBox17.Text Else Form1.TextBox17.Text = Label7.Text
-
-                Me.Close()
-            Else : Me.Close()
-
-            End If
-
-            ' Every timer is stopped so that no later tick changes the score, the letter or the
-            ' countdown once it has reached zero.
-            Timer1.Enabled = False
-            Timer2.Enabled = False
-            Timer3.Enabled = False
-            Timer4.Enabled = False
-            Timer5.Enabled = False
-            Label1.Visible = False
-            TextBox1.Enabled = False
-            CheckBox1.Enabled = False
-            PauzaToolStripMenuItem.ShortcutKeys = Keys.Control Or Keys.P
-            Button2.Enabled = False
-            Form34.RichTextBox1.Text = "Druh testu: Písmena - středně těžká konfigurace; časový limit: 60 sekund; počet napsaných písmen: " + Label7.Text + " ; Tento soubor byl vytvořen aplikací Písmenka 2007 Pro."
-            PauzaToolStripMenuItem.ShortcutKeys = Keys.None
-
-        End If
-
+    Public Sub New()
+        Label11.Text = "- středně těžká konfigurace"
     End Sub
 
-    Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
+    Protected Overrides Function Pocet() As Integer
+        Return 41
+    End Function
 
-    End Sub
+    Protected Overrides Function Rekord() As TextBox
+        Return Form1.TextBox18
+    End Function
+
+    Protected Overrides Function Historie() As TextBox
+        Return Form1.TextBox17
+    End Function
+
+    Protected Overrides Function Vysledek() As Dialog2
+        Return Form34
+    End Function
+
+    Protected Overrides Function Zastaveni() As Form
+        Return Form35
+    End Function
 
     ''' <summary>
     ''' Maps Label3's number to the letter shown in Label5: 1–26 are a–z and 27–41 are accented small
     ''' letters. Each match turns Timer2 off, so one letter is drawn per enable. While Label3 holds no
     ''' listed value, Timer2 keeps retrying every 10 ms and Label5 keeps its old letter.
     ''' </summary>
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+    Protected Overrides Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Label3.Text = "1" Then
             Label5.Text = "a"
             Timer2.Enabled = False
@@ -227,316 +199,5 @@ Public Class Form33
             Label5.Text = "ě"
             Timer2.Enabled = False
         End If
-    End Sub
-
-    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-    
-    End Sub
-
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Timer5 is stopped, so from now on only Timer3 advances Label3, starting from whatever
-        ' value Timer5 left. The first letter therefore depends on the moment of the click.
-        Timer1.Enabled = True
-        Timer2.Enabled = True
-        Timer3.Enabled = True
-        Timer4.Enabled = True
-        Timer5.Enabled = False
-        ' A disabled Button1 is what Button2_Click and FormClosing take to mean that a test is
-        ' running.
-        Button1.Enabled = False
-        Button2.Enabled = True
-        CheckBox1.Enabled = True
-        TextBox1.Enabled = True
-        TextBox1.Focus()
-        Panel7.Visible = True
-        Label1.Visible = True
-       
-
-    End Sub
-
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click
-
-    End Sub
-
-    Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
-
-    End Sub
-
-    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
-        ' Polled every 10 ms. The empty check keeps an empty box from matching the empty Label5
-        ' before Timer2 has put the first letter into it.
-        If TextBox1.Text = Label5.Text Then
-           If TextBox1.Text <> "" Then
-
-                ' A missing key counts as "ne", so the sound is off by default.
-                If GetSetting(Application.ProductName, Form1.Label1.Text, "zvuk", "ne") = "ano" Then
-                    Me.WMP1.Ctlcontrols.play()
-                End If
-
-                ' Label9 stays "0" until the test is first resumed after a pause, and stays "1"
-                ' from then on.
-                If Label9.Text = "0" Then
-                    ' String plus number is numeric addition in VB, so "7" becomes "8".
-                    Label7.Text = Label7.Text + 1
-                    TextBox1.Text = ""
-                    ' Re-enabling Timer2 draws the next letter from Label3's current value, which
-                    ' Timer3 keeps cycling.
-                    Timer2.Enabled = True
-
-
-                Else
-                    ' Resuming restarts only Timer1 and Timer4, so the letter cycle is restarted
-                    ' here on the first correct letter. Timer5 is restarted as well, and from then
-                    ' on it copies Label4 into Label3 on every tick.
-                    Label7.Text = Label7.Text + 1
-                    TextBox1.Text = ""
-                    Timer2.Enabled = True
-                    Timer1.Enabled = True
-                    Timer2.Enabled = True
-                    Timer3.Enabled = True
-                    Timer4.Enabled = True
-                    Timer5.Enabled = True
-
-                End If
-            End If
-        End If
-     
-    End Sub
-
-    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click
-
-    End Sub
-
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' If Button1 is still enabled, no test has started and the window simply closes. Otherwise
-        ' Form35 is shown and pausing is switched off.
-        If Button1.Enabled = True Then
-            Me.Close()
-
-        Else : Form35.Show()
-            CheckBox1.Enabled = False
-            PauzaToolStripMenuItem.ShortcutKeys = Keys.None
-        End If
-
-
-    End Sub
-
-    Private Sub Timer3_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
-        ' Uses the same string-to-number step as the score. Label3 cycles from 1 to 41, because 42
-        ' is replaced by 1 at once: "41" → "42" → "1".
-        Label3.Text = Label3.Text + 1
-        If Label3.Text = "42" Then
-            Label3.Text = "1"
-        End If
-    End Sub
-
-    Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
-        ' Runs every 1 ms from load until the test starts, so Label3 holds an arbitrary position
-        ' when the test begins.
-        Label4.Text = Label4.Text + 1
-        If Label4.Text = "42" Then
-            Label4.Text = "1"
-        End If
-        Label3.Text = Label4.Text
-
-    End Sub
-
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        ' Pause stops every timer, so neither the countdown nor the letter draw advances, and the
-        ' box stays locked until resume.
-        If CheckBox1.Checked = True Then
-            Timer1.Enabled = False
-            Timer2.Enabled = False
-            Timer3.Enabled = False
-            Timer4.Enabled = False
-            Timer5.Enabled = False
-            TextBox1.Enabled = False
-        End If
-
-        If CheckBox1.Checked = False Then
-
-            ' Only the countdown and the input check restart. Timer2, Timer3 and Timer5 stay off
-            ' until Timer4 sees the next correct letter.
-            Timer4.Enabled = True
-            Timer1.Enabled = True
-            Label9.Text = "1"
-            ' Label8 keeps the letter that was on screen at the moment of resuming.
-            Label8.Text = Label5.Text
-            TextBox1.Enabled = True
-            TextBox1.Focus()
-
-        End If
-
-    End Sub
-
-    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.Click
-
-    End Sub
-
-    Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-    End Sub
-
-    Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
-        Label5.Text = Label8.Text
-
-
-    End Sub
-
-    Private Sub Form2_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Saving on close applies only to a running test that has not timed out (Label2 still
-        ' "ano"), and only when "preruseni" is "ano". Its default is "ne".
-        If Button1.Enabled = False Then
-
-            If Label2.Text = "ano" Then
-
-                If GetSetting(Application.ProductName, Form1.Label1.Text, "preruseni", "ne") = "ano" Then
-
-                    If Val(Label7.Text) > Val(Form1.TextBox18.Text) Then Form1.TextBox18.Text = Label7.Text
-                    If Form1.TextBox17.Text <> "" Then Form1.TextBox17.Text = Label7.Text + ", " + Form1.TextBox17.Text Else Form1.TextBox17.Text = Label7.Text
-
-                End If
-
-            End If
-
-        End If
-        ' Restores the volume of Form1's player that Label16 captured at load, undoing any change
-        ' made there.
-        Form1.WMP1.settings.volume = Label16.Text
-
-    End Sub
-
-    Private Sub Form2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-     
-    End Sub
-
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' With autoStart off, setting URL only loads the file. It plays in Timer4 on each correct
-        ' letter.
-        WMP1.settings.autoStart = False
-        WMP1.settings.volume = 100
-        WMP1.URL = Application.StartupPath + "\Zvuk.mp3"
-
-        Label14.Text = Form1.TextBox18.Text
-
-        ' When "hned" is "ano", the test starts at once using the same steps as Button1_Click. The
-        ' two lists must be kept in step.
-        If GetSetting(Application.ProductName, Form1.Label1.Text, "hned", "ne") = "ano" Then
-            Timer1.Enabled = True
-            Timer2.Enabled = True
-            Timer3.Enabled = True
-            Timer4.Enabled = True
-            Timer5.Enabled = False
-            Button1.Enabled = False
-            Button2.Enabled = True
-            CheckBox1.Enabled = True
-            TextBox1.Enabled = True
-            TextBox1.Focus()
-            Panel7.Visible = True
-            Label1.Visible = True
-
-        End If
-
-        ' Captured before the volume may be changed below, so FormClosing can put back the
-        ' original value.
-        Label16.Text = Form1.WMP1.settings.volume
-
-        If GetSetting(Application.ProductName, Form1.Label1.Text, "zmenahlasitosti", "ne") = "ano" Then
-
-            Form1.WMP1.settings.volume = GetSetting(Application.ProductName, Form1.Label1.Text, "hlasitost2", 50)
-        End If
-        ' From here on, a failing statement is skipped and the next one runs. For example, if RTF4
-        ' has fewer lines than an index used below, that one colour stays unchanged.
-        On Error Resume Next
-        If GetSetting(Application.ProductName, Form1.Label1.Text, "skin_zpusob", "preddef") = "preddef" And GetSetting(Application.ProductName, Form1.Label1.Text, "skin_preddef", "Klasický (výchozí)") = "Klasický (výchozí)" Then
-        Else
-
-            Me.BackColor = Color.FromName(Form1.RTF4.Lines(11))
-            Label5.BackColor = Color.FromName(Form1.RTF4.Lines(11))
-            TextBox1.BackColor = Color.FromName(Form1.RTF4.Lines(11))
-            Panel1.BackColor = Color.FromName(Form1.RTF4.Lines(12))
-            Panel5.BackColor = Color.FromName(Form1.RTF4.Lines(12))
-            Panel7.BackColor = Color.FromName(Form1.RTF4.Lines(12))
-            Label6.BackColor = Color.FromName(Form1.RTF4.Lines(12))
-            Label7.BackColor = Color.FromName(Form1.RTF4.Lines(12))
-            Label13.BackColor = Color.FromName(Form1.RTF4.Lines(12))
-            Label14.BackColor = Color.FromName(Form1.RTF4.Lines(12))
-            Panel2.BackColor = Color.FromName(Form1.RTF4.Lines(13))
-
-            Label11.ForeColor = Color.FromName(Form1.RTF4.Lines(5))
-            Label12.ForeColor = Color.FromName(Form1.RTF4.Lines(5))
-            Label15.ForeColor = Color.FromName(Form1.RTF4.Lines(5))
-            Label6.ForeColor = Color.FromName(Form1.RTF4.Lines(5))
-            Label7.ForeColor = Color.FromName(Form1.RTF4.Lines(5))
-            Label13.ForeColor = Color.FromName(Form1.RTF4.Lines(5))
-            Label14.ForeColor = Color.FromName(Form1.RTF4.Lines(5))
-            Label1.ForeColor = Color.FromName(Form1.RTF4.Lines(5))
-            CheckBox1.ForeColor = Color.FromName(Form1.RTF4.Lines(5))
-            Button1.ForeColor = Color.FromName(Form1.RTF4.Lines(6))
-            Button2.ForeColor = Color.FromName(Form1.RTF4.Lines(6))
-        End If
-
-        ' Runs after the theme, so "barvy" set to "ne" overrides it with grey tones and swaps the
-        ' header picture.
-        If GetSetting(Application.ProductName, Form1.Label1.Text, "barvy", "ano") = "ne" Then
-            Me.BackColor = Color.WhiteSmoke
-            TextBox1.BackColor = Color.WhiteSmoke
-
-            Panel1.BackColor = Color.Gainsboro
-
-            Panel2.BackColor = Color.Gainsboro
-            Panel5.BackColor = Color.Gainsboro
-            Panel7.BackColor = Color.Gainsboro
-            Label6.BackColor = Color.Gainsboro
-            Label7.BackColor = Color.Gainsboro
-            Label13.BackColor = Color.Gainsboro
-            Label14.BackColor = Color.Gainsboro
-            PictureBox4.Visible = False
-            PictureBox1.Visible = True
-            Label10.ForeColor = Color.Black
-        End If
-
-    End Sub
-
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-    End Sub
-
-    ''' <summary>
-    ''' Ctrl+P toggles the check box. Changing Checked raises CheckedChanged, which runs its own
-    ''' timer handling again after this block. Like the check box, it acts only during a test.
-    ''' </summary>
-    Private Sub PauzaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauzaToolStripMenuItem.Click
-
-        If CheckBox1.Enabled = False Then Exit Sub
-        If CheckBox1.Checked = True Then
-            Timer1.Enabled = False
-            Timer2.Enabled = False
-            Timer3.Enabled = False
-            Timer4.Enabled = False
-            Timer5.Enabled = False
-            TextBox1.Enabled = False
-            CheckBox1.Checked = False
-        ElseIf CheckBox1.Checked = False Then
-
-            Timer4.Enabled = True
-            Timer1.Enabled = True
-            Label9.Text = "1"
-            Label8.Text = Label5.Text
-            TextBox1.Enabled = True
-            TextBox1.Focus()
-            CheckBox1.Checked = True
-        Else
-        End If
-
-    End Sub
-
-    Private Sub Timer7_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Label1.Text = Label1.Text + " s"
-
-    End Sub
-
-    Private Sub Panel2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel2.Paint
-
     End Sub
 End Class

@@ -1,4 +1,27 @@
 Public Class Form39
+    ' The other letter tests (Form30, Form33, Form36) inherit this one and override these parts and
+    ' Timer2_Tick, their letter table: the table's size, Form1's best and history boxes of the
+    ' test, and its result and stop dialogs. Label11 names the test in the summary.
+    Protected Overridable Function Pocet() As Integer
+        Return 79
+    End Function
+
+    Protected Overridable Function Rekord() As TextBox
+        Return Form1.TextBox14
+    End Function
+
+    Protected Overridable Function Historie() As TextBox
+        Return Form1.TextBox13
+    End Function
+
+    Protected Overridable Function Vysledek() As Dialog2
+        Return Form40
+    End Function
+
+    Protected Overridable Function Zastaveni() As Form
+        Return Form41
+    End Function
+
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
 
@@ -18,16 +41,16 @@ Public Class Form39
             ' Settings are read from the section named by Form1.Label1.Text. A missing key counts
             ' as "ano", so by default the result goes to Form40 instead of being saved here.
             If GetSetting(Application.ProductName, Form1.Label1.Text, "konectestu", "ano") = "ano" Then
-                Form40.Show()
+                Vysledek().Show()
 
             ElseIf GetSetting(Application.ProductName, Form1.Label1.Text, "vysledky", "ano") = "ano" Then
 
                 ' Val yields 0 for empty or non-numeric text, so an empty best score is replaced
                 ' by any count above zero.
-                If Val(Label7.Text) > Val(Form1.TextBox14.Text) Then Form1.TextBox14.Text = Label7.Text
+                If Val(Label7.Text) > Val(Rekord().Text) Then Rekord().Text = Label7.Text
                 ' New results are put in front of the history. A count of 15 with history "12, 9"
                 ' gives "15, 12, 9", and an empty history becomes just "15".
-                If Form1.TextBox13.Text <> "" Then Form1.TextBox13.Text = Label7.Text + ", " + Form1.TextBox13.Text Else Form1.TextBox13.Text = Label7.Text
+                If Historie().Text <> "" Then Historie().Text = Label7.Text + ", " + Historie().Text Else Historie().Text = Label7.Text
 
                 Me.Close()
             Else : Me.Close()
@@ -46,7 +69,7 @@ Public Class Form39
             CheckBox1.Enabled = False
             PauzaToolStripMenuItem.ShortcutKeys = Keys.Control Or Keys.P
             Button2.Enabled = False
-            Form40.RichTextBox1.Text = "Druh testu: Písmena - konfigurace původních Písmenek; časový limit: 60 sekund; počet napsaných písmen: " + Label7.Text + " ; Tento soubor byl vytvořen aplikací Písmenka 2007 Pro."
+            Vysledek().RichTextBox1.Text = "Druh testu: Písmena " + Label11.Text + "; časový limit: 60 sekund; počet napsaných písmen: " + Label7.Text + " ; Tento soubor byl vytvořen aplikací Písmenka 2007 Pro."
             PauzaToolStripMenuItem.ShortcutKeys = Keys.None
 
         End If
@@ -63,7 +86,7 @@ Public Class Form39
     ''' Label3 holds no listed value, Timer2 keeps retrying every 10 ms and Label5 keeps its old
     ''' letter.
     ''' </summary>
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+    Protected Overridable Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         If Label3.Text = "1" Then
             Label5.Text = "a"
             Timer2.Enabled = False
@@ -470,7 +493,7 @@ Public Class Form39
         If Button1.Enabled = True Then
             Me.Close()
 
-        Else : Form41.Show()
+        Else : Zastaveni().Show()
             CheckBox1.Enabled = False
             PauzaToolStripMenuItem.ShortcutKeys = Keys.None
         End If
@@ -479,10 +502,10 @@ Public Class Form39
     End Sub
 
     Private Sub Timer3_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
-        ' Uses the same string-to-number step as the score. Label3 cycles from 1 to 79, because 80
-        ' is replaced by 1 at once: "79" → "80" → "1".
+        ' Uses the same string-to-number step as the score. Label3 cycles from 1 to Pocet(), because
+        ' the number after it is replaced by 1 at once: "79" → "80" → "1" here.
         Label3.Text = Label3.Text + 1
-        If Label3.Text = "80" Then
+        If Label3.Text = CStr(Pocet() + 1) Then
             Label3.Text = "1"
         End If
     End Sub
@@ -491,7 +514,7 @@ Public Class Form39
         ' Runs every 1 ms from load until the test starts, so Label3 holds an arbitrary position
         ' when the test begins.
         Label4.Text = Label4.Text + 1
-        If Label4.Text = "80" Then
+        If Label4.Text = CStr(Pocet() + 1) Then
             Label4.Text = "1"
         End If
         Label3.Text = Label4.Text
@@ -549,8 +572,8 @@ Public Class Form39
 
                 If GetSetting(Application.ProductName, Form1.Label1.Text, "preruseni", "ne") = "ano" Then
 
-                    If Val(Label7.Text) > Val(Form1.TextBox14.Text) Then Form1.TextBox14.Text = Label7.Text
-                    If Form1.TextBox13.Text <> "" Then Form1.TextBox13.Text = Label7.Text + ", " + Form1.TextBox13.Text Else Form1.TextBox13.Text = Label7.Text
+                    If Val(Label7.Text) > Val(Rekord().Text) Then Rekord().Text = Label7.Text
+                    If Historie().Text <> "" Then Historie().Text = Label7.Text + ", " + Historie().Text Else Historie().Text = Label7.Text
 
                 End If
 
@@ -574,7 +597,7 @@ Public Class Form39
         WMP1.settings.volume = 100
         WMP1.URL = Application.StartupPath + "\Zvuk.mp3"
 
-        Label14.Text = Form1.TextBox14.Text
+        Label14.Text = Rekord().Text
 
         ' When "hned" is "ano", the test starts at once using the same steps as Button1_Click. The
         ' two lists must be kept in step.
