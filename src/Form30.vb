@@ -1,6 +1,7 @@
 ''' <summary>
-''' Letter test, jednoduchá konfigurace (the easy one): Form39's test with its own letter table. Its best and
-''' history go to Form1.TextBox20/TextBox19, its result dialog is Form31 and its stop dialog Form32.
+''' Letter test, jednoduchá konfigurace (the easy one): Form39's test kept to the first 26 letters of its
+''' table, a–z (Pocet). Its best and history go to Form1.TextBox20/TextBox19, its result dialog is
+''' Form31 and its stop dialog Form32.
 ''' </summary>
 Public Class Form30
     Inherits Form39
@@ -28,116 +29,4 @@ Public Class Form30
     Protected Overrides Function Zastaveni() As Form
         Return Form32
     End Function
-
-    ''' <summary>
-    ''' Maps Label3's number to the letter shown in Label5: 1–26 are a–z. Each match turns Timer2 off,
-    ''' so one letter is drawn per enable. While Label3 holds no listed value, Timer2 keeps retrying
-    ''' every 10 ms and Label5 keeps its old letter.
-    ''' </summary>
-    Protected Overrides Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Label3.Text = "1" Then
-            Label5.Text = "a"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "2" Then
-            Label5.Text = "b"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "3" Then
-            Label5.Text = "c"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "4" Then
-            Label5.Text = "d"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "5" Then
-            Label5.Text = "e"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "6" Then
-            Label5.Text = "f"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "7" Then
-            Label5.Text = "g"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "8" Then
-            Label5.Text = "h"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "9" Then
-            Label5.Text = "i"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "10" Then
-            Label5.Text = "j"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "11" Then
-            Label5.Text = "k"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "12" Then
-            Label5.Text = "l"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "13" Then
-            Label5.Text = "m"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "14" Then
-            Label5.Text = "n"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "15" Then
-            Label5.Text = "o"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "16" Then
-            Label5.Text = "p"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "17" Then
-            Label5.Text = "q"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "18" Then
-            Label5.Text = "r"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "19" Then
-            Label5.Text = "s"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "20" Then
-            Label5.Text = "t"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "21" Then
-            Label5.Text = "u"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "22" Then
-            Label5.Text = "v"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "23" Then
-            Label5.Text = "w"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "24" Then
-            Label5.Text = "x"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "25" Then
-            Label5.Text = "y"
-            Timer2.Enabled = False
-        End If
-        If Label3.Text = "26" Then
-            Label5.Text = "z"
-            Timer2.Enabled = False
-        End If
-    End Sub
 End Class
