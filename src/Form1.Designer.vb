@@ -430,7 +430,7 @@ Partial Class Form1
         'LicenčníUjednáníToolStripMenuItem
         '
         Me.LicenčníUjednáníToolStripMenuItem.Name = "LicenčníUjednáníToolStripMenuItem"
-        Me.LicenčníUjednáníToolStripMenuItem.Text = "Licenční ujednání"
+        Me.LicenčníUjednáníToolStripMenuItem.Text = "Víte že..."
         '
         'VyhledatAktualizaceToolStripMenuItem
         '
@@ -498,7 +498,7 @@ Partial Class Form1
         'ToolStripButton7
         '
         Me.ToolStripButton7.Name = "ToolStripButton7"
-        Me.ToolStripButton7.Text = "Licenční ujednání"
+        Me.ToolStripButton7.Text = "Víte že..."
         '
         'ToolStripSplitButton1
         '

@@ -61,6 +61,17 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub TheDescriptionShownAfterLoggingInWithoutItStaysAboveTheStatusBar()
+        Dim main = Open()
+        If main.MenuPopis.Checked Then main.MenuPopis.PerformClick()
+        main.OdhlásitSeToolStripMenuItem.PerformClick()
+        main = LogInAgain("okno")
+        main.MenuPopis.PerformClick()
+        Assert.InRange(main.GroupBox2.Bottom, 0, main.StatusStrip1.Top)
+        main.Close()
+    End Sub
+
+    <Fact>
     Public Sub ExportThenImportRestoresASettingAndImportRejectsOtherFiles()
         Dim folder = Path.Combine(Path.GetTempPath(), "pismenka-okno")
         Directory.CreateDirectory(folder)

@@ -28,6 +28,11 @@ Public Class SettingsTests
         End Try
     End Sub
 
+    ' Presses a key in the main window as its menu shortcuts receive it.
+    Private Shared Sub Press(ByVal main As Form1, ByVal keys As Keys)
+        GetType(Form).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {Message.Create(main.Handle, &H100, IntPtr.Zero, IntPtr.Zero), keys})
+    End Sub
+
     <Fact>
     Public Sub AChangeOnEachTabIsSavedAppliedAndReadBackOnReopening()
         Dim main = LogInNastaveni()
@@ -83,6 +88,36 @@ Public Class SettingsTests
         Assert.Equal(psk, f.TextBox2.Text)
         Assert.Equal("Můj skin", f.Label48.Text)
         f.Button1.PerformClick()
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub NadstandardniStyleIsAppliedAgainAtLogin()
+        Dim main = LogInNastaveni()
+        Dim f = Open(main)
+        f.RadioButton5.PerformClick()
+        f.Button2.PerformClick()
+        main.OdhlásitSeToolStripMenuItem.PerformClick()
+        main = LogInAgain("nastaveni")
+        Assert.Equal(ToolStripRenderMode.System, main.MenuStrip1.RenderMode)
+        main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TheDefaultShortcutsAndOneChosenInNastaveniOpenTheirItems()
+        Dim main = LogInNastaveni()
+        Press(main, Keys.F1)
+        Assert.True(Forms.Form26.Visible)
+        Answer(DialogResult.OK, Sub() Press(main, Keys.Control Or Keys.N))
+        Dim f = Forms.Form8
+        Assert.True(f.Visible)
+        f.CheckedListBox1.SelectedIndex = 1
+        f.ComboBox1.Text = "F6"
+        f.Button2.PerformClick()
+        Press(main, Keys.F6)
+        Assert.True(Forms.Form12.Visible)
+        Forms.Form12.Close()
+        Forms.Form26.Close()
         main.Close()
     End Sub
 End Class
