@@ -88,4 +88,25 @@ Public Class DialogTests
         Assert.Equal("http://homepage.example", Forms.Form16.ToolStripTextBox1.Text)
         main.Close()
     End Sub
+
+    <Fact>
+    Public Sub TheGuideSavesOnDokoncitAndNothingOnStorno()
+        Dim main = Prihlasit()
+        main.SpustitPrůvodceProgramemPísmenkaToolStripMenuItem.PerformClick()
+        Forms.Form25.CheckBox5.Checked = False
+        Forms.Form25.Button3.PerformClick()
+        Assert.Equal("ano", GetSetting(ProductName, "dialogy", "stav", "ano"))
+        main.SpustitPrůvodceProgramemPísmenkaToolStripMenuItem.PerformClick()
+        Dim pruvodce = Forms.Form25
+        Assert.True(pruvodce.CheckBox5.Checked)
+        pruvodce.CheckBox5.Checked = False
+        pruvodce.Button2.PerformClick()
+        pruvodce.Button2.PerformClick()
+        pruvodce.Button2.PerformClick() ' Další >, Další >, Dokončit
+        Assert.Equal("ne", GetSetting(ProductName, "dialogy", "stav", "ano"))
+        Assert.False(main.StatusStrip1.Visible)
+        main.MenuStav.PerformClick() ' the status bar back for the other tests
+        main.Close()
+    End Sub
+
 End Class
