@@ -23,6 +23,7 @@ Partial Class Form9
         Me.Label2 = New System.Windows.Forms.Label
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
         Me.Button1 = New System.Windows.Forms.Button
+        Me.Button2 = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'Label1
@@ -39,9 +40,9 @@ Partial Class Form9
         Me.Label2.Font = New System.Drawing.Font("Tahoma", 8.25!)
         Me.Label2.Location = New System.Drawing.Point(12, 36)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(416, 130)
+        Me.Label2.Size = New System.Drawing.Size(330, 130)
         Me.Label2.TabIndex = 1
-        Me.Label2.Text = "Dialog Víte že... vás informuje o složitějších a méně přistupnějších, avšak o to více zajímavějších funkcích programu Písmenka. V zásobě jich má velké množství, proto se při každém jeho otevření můžete dozvědět něco nového. Dialog ovládáte pomocí dvou tlačítek v pravé části okna - pomocí tlačítka Další tip náhodně zobrazujete tipy. Pomocí tlačítka Zavřít dialog uzavřete. Pokud nechcete dialog zobrazovat při každém spuštění, jak je standardně nastaveno, odškrtněte zaškrtávací políčko v dolní části formuláře."
+        Me.Label2.Text = ""
         '
         'CheckBox1
         '
@@ -49,17 +50,26 @@ Partial Class Form9
         Me.CheckBox1.Location = New System.Drawing.Point(12, 176)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(300, 20)
-        Me.CheckBox1.TabIndex = 2
+        Me.CheckBox1.TabIndex = 4
         Me.CheckBox1.Text = "Po spuštění zobrazit dialog Víte že..."
         '
         'Button1
         '
         Me.Button1.Font = New System.Drawing.Font("Tahoma", 8.25!)
-        Me.Button1.Location = New System.Drawing.Point(353, 174)
+        Me.Button1.Location = New System.Drawing.Point(353, 65)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 3
         Me.Button1.Text = "Zavřít"
+        '
+        'Button2
+        '
+        Me.Button2.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Button2.Location = New System.Drawing.Point(353, 36)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(75, 23)
+        Me.Button2.TabIndex = 2
+        Me.Button2.Text = "Další tip"
         '
         'Form9
         '
@@ -70,6 +80,7 @@ Partial Class Form9
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Button2)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -84,5 +95,6 @@ Partial Class Form9
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
 
 End Class

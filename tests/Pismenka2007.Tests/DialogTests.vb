@@ -109,4 +109,13 @@ Public Class DialogTests
         main.Close()
     End Sub
 
+    <Fact>
+    Public Sub DalsiTipShowsAnotherTip()
+        Dim main = Prihlasit()
+        main.LicenčníUjednáníToolStripMenuItem.PerformClick()
+        Dim tip = Forms.Form9.Label2.Text
+        Forms.Form9.Button2.PerformClick()
+        Assert.NotEqual(tip, Forms.Form9.Label2.Text)
+        main.Close()
+    End Sub
 End Class
