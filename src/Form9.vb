@@ -1,5 +1,5 @@
 ''' <summary>
-''' "Víte že..." (menu Licenční ujednání, toolbar ToolStripButton7, and at login while "viteze" is "ano"): shows one
+''' "Víte že..." (Nápověda menu and toolbar ToolStripButton7, and at login while "viteze" is "ano"): shows one
 ''' tip at random when it opens, and Další tip (Button2) another one at random. The tips are sentences of the help
 ''' (Form26) about features that are easy to miss. CheckBox1 is the "viteze" setting (open at start).
 ''' </summary>
