@@ -132,15 +132,8 @@ Partial Public Class Form1
         ' A play count this large makes the background media repeat for far longer than any
         ' session.
         WMP1.settings.playCount = 999999999
-        ' The rest reads back what FormClosing and Nastavení save; the view follows once the form is shown.
-        If GetSetting(Application.ProductName, Label1.Text, "styl", "ne") = "ano" Then
-            MenuStrip1.RenderMode = ToolStripRenderMode.System
-            ToolStrip1.RenderMode = ToolStripRenderMode.System
-        Else
-            MenuStrip1.RenderMode = ToolStripRenderMode.ManagerRenderMode
-            ToolStrip1.RenderMode = ToolStripRenderMode.ManagerRenderMode
-        End If
-        NastavZkratky()
+        ' The rest reads back what FormClosing saves; the view, style and shortcuts follow once the form
+        ' is shown (Form1_Shown).
         TextBox1.Text = GetSetting(Application.ProductName, Label1.Text, "test1a", TextBox1.Text)
         TextBox2.Text = GetSetting(Application.ProductName, Label1.Text, "test1b", TextBox2.Text)
         TextBox4.Text = GetSetting(Application.ProductName, Label1.Text, "test2a", TextBox4.Text)
@@ -182,23 +175,32 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Restores the view. Each View item's handler flips the state it finds, so the item is first set
-    ''' to the opposite of the saved value. It runs once the form is shown: under Mono a description
-    ''' box hidden before that lands off the window when it is shown again.
+    ''' Applies once the form is shown what Nastavení saves for this window: under Mono a description box
+    ''' hidden before that lands off the window when it is shown again.
     ''' </summary>
     Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        PouzitNastaveni()
+    End Sub
+    ''' <summary>
+    ''' Applies the saved menu style (styl), view (nastroj, stav, popis) and menu shortcuts (zkratka1..16).
+    ''' Form1_Shown, Nastavení's save and the guide's Dokončit call it. Each View item's handler flips the
+    ''' state it finds, so the item is first set to the opposite of the saved value.
+    ''' </summary>
+    Friend Sub PouzitNastaveni()
+        If GetSetting(Application.ProductName, Label1.Text, "styl", "ne") = "ano" Then
+            MenuStrip1.RenderMode = ToolStripRenderMode.System
+            ToolStrip1.RenderMode = ToolStripRenderMode.System
+        Else
+            MenuStrip1.RenderMode = ToolStripRenderMode.ManagerRenderMode
+            ToolStrip1.RenderMode = ToolStripRenderMode.ManagerRenderMode
+        End If
         MenuNastroj.Checked = GetSetting(Application.ProductName, Label1.Text, "nastroj", "ano") <> "ano"
         MenuNastroj_Click(Nothing, Nothing)
         MenuStav.Checked = GetSetting(Application.ProductName, Label1.Text, "stav", "ano") <> "ano"
         MenuStav_Click(Nothing, Nothing)
         MenuPopis.Checked = GetSetting(Application.ProductName, Label1.Text, "popis", "ano") <> "ano"
         MenuPopis_Click(Nothing, Nothing)
-    End Sub
-    ''' <summary>
-    ''' Sets the shortcut of each menu item that Nastavení lists (zkratka1..zkratka16, in its order and
-    ''' with its defaults; "Žádná zkratka" is none). Load and Nastavení's save call it.
-    ''' </summary>
-    Friend Sub NastavZkratky()
+        ' The items that Nastavení lists, in its order and with its defaults; "Žádná zkratka" is none.
         Dim polozky() As ToolStripMenuItem = {SpustitPrůvodceProgramemPísmenkaToolStripMenuItem, UpravitÚčetToolStripMenuItem, SmazatÚčetToolStripMenuItem, UložitUživatelskáNastaveníToolStripMenuItem, OdhlásitSeBezUloženíNastaveníToolStripMenuItem, UkončitProgramBezUloženíNastaveníToolStripMenuItem, NastaveníToolStripMenuItem, OdhlásitSeToolStripMenuItem, UkončitToolStripMenuItem, MenuNastroj, MenuStav, MenuPopis, TémataNápovědyToolStripMenuItem, LicenčníUjednáníToolStripMenuItem, VyhledatAktualizaceToolStripMenuItem, OProgramuToolStripMenuItem}
         For i As Integer = 0 To 15
             Dim zkratka As String = GetSetting(Application.ProductName, Label1.Text, "zkratka" & (i + 1), Choose(i + 1, "Ctrl+P", "", "", "", "", "", "Ctrl+N", "", "Alt+F4", "", "", "", "F1", "", "", ""))

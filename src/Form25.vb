@@ -3,7 +3,7 @@
 ''' navigation strip at the top (Label1-3; the current one is bold, clicking one goes to it). The introduction
 ''' holds the help topics "Základní prvky programu" and "Testy a jejich využití"; Nastavení holds the basic
 ''' settings of Nastavení's Obecné tab. On the last step Další > becomes Dokončit, which saves them under
-''' Nastavení's keys and applies the view items through Form1's Zobrazit menu. Storno closes without saving.
+''' Nastavení's keys and has Form1 apply the view items. Storno closes without saving.
 ''' </summary>
 Public Class Form25
     Private krok As Integer
@@ -48,8 +48,8 @@ Public Class Form25
     End Sub
 
     ''' <summary>
-    ''' Další >, or Dokončit on the last step: saves every check box under its key and shows or hides the toolbar,
-    ''' status bar and test description by clicking Form1's Zobrazit items (they toggle) where they differ.
+    ''' Další >, or Dokončit on the last step: saves every check box under its key and has Form1 apply the saved view
+    ''' (toolbar, status bar, test description), as Nastavení's save does.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If krok < 2 Then
@@ -59,10 +59,7 @@ Public Class Form25
         For i = 0 To 5
             SaveSetting(Application.ProductName, Sekce(i), klice(i), IIf(policka(i).Checked, "ano", "ne"))
         Next
-        Dim zobrazit() As ToolStripMenuItem = {Form1.MenuNastroj, Form1.MenuStav, Form1.MenuPopis}
-        For i = 0 To 2
-            If zobrazit(i).Checked <> policka(i + 3).Checked Then zobrazit(i).PerformClick()
-        Next
+        Form1.PouzitNastaveni()
         Me.Close()
     End Sub
 

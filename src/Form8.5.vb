@@ -55,10 +55,9 @@ Partial Public Class Form8
 
     ''' <summary>
     ''' Saves every setting Form8_Load reads, in the same section and with the same values, and
-    ''' applies it to the main window as the settings import does. The toolbar, status bar,
-    ''' description and music are switched by clicking Form1's own menu items, whose handlers
-    ''' show or hide them and save the key; Form1 sets the menu shortcuts anew. The music stays
-    ''' paused until this window closes.
+    ''' applies it to the main window: Form1 applies the saved style, view and shortcuts itself, and
+    ''' the music is switched by clicking Form1's own menu items. The music stays paused until this
+    ''' window closes.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         SaveSetting(Application.ProductName, Form1.Label1.Text, "viteze", IIf(CheckBox1.Checked, "ano", "ne"))
@@ -102,17 +101,7 @@ Partial Public Class Form8
         SaveSetting(Application.ProductName, Form1.Label1.Text, "skin_preddef", ListBox1.Text)
         SaveSetting(Application.ProductName, Form1.Label1.Text, "skin_soubor", TextBox2.Text)
 
-        If Form1.MenuNastroj.Checked <> CheckBox7.Checked Then Form1.MenuNastroj.PerformClick()
-        If Form1.MenuStav.Checked <> CheckBox5.Checked Then Form1.MenuStav.PerformClick()
-        If Form1.MenuPopis.Checked <> CheckBox6.Checked Then Form1.MenuPopis.PerformClick()
-        Form1.NastavZkratky()
-        If RadioButton5.Checked = True Then
-            Form1.MenuStrip1.RenderMode = ToolStripRenderMode.System
-            Form1.ToolStrip1.RenderMode = ToolStripRenderMode.System
-        Else
-            Form1.MenuStrip1.RenderMode = ToolStripRenderMode.ManagerRenderMode
-            Form1.ToolStrip1.RenderMode = ToolStripRenderMode.ManagerRenderMode
-        End If
+        Form1.PouzitNastaveni()
         If RadioButton2.Checked = True Then
             ' MenuNastav loads the chosen track only when it switches on, so it is switched off first.
             Form1.MenuNastav.Checked = False
