@@ -528,8 +528,8 @@ Partial Public Class Form1
 
     Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Form8.Show()
-        ' Select is called after Show, once Form8 is displayed.
-        Form8.TabPage3.Select()
+        ' The tab is chosen after Show, once Form8 is displayed.
+        Form8.TabControl1.SelectedTab = Form8.TabPage3
     End Sub
 
     Private Sub NavštívitDomovskouStránkuProgramuToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
