@@ -686,8 +686,7 @@ Public Class Form27
 
                 ' Label9 stays "0" until the first resume. A resume restarts only Timer1 and
                 ' Timer4, so the current word stays on screen. The first match after a resume then
-                ' restarts every timer, Timer5 included, and Timer5 again overwrites Label3 from
-                ' Label4 on each tick.
+                ' restarts every timer except Timer5, so Label3 keeps following Timer3's stepping.
                 If Label9.Text = "0" Then
                     Label7.Text = Label7.Text + 1
                     ' After the box is cleared it no longer equals the old word still shown in
@@ -704,7 +703,7 @@ Public Class Form27
                     Timer2.Enabled = True
                     Timer3.Enabled = True
                     Timer4.Enabled = True
-                    Timer5.Enabled = True
+                    Timer5.Enabled = False
                 End If
             End If
         End If
