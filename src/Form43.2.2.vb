@@ -330,9 +330,11 @@ Partial Public Class Form43
                     SaveSetting(Application.ProductName, Form1.Label1.Text, "test-s4-C", TextBox65.Text)
                 End If
 
-                ' Shown whenever both checks pass. This includes the case where ComboBox1.Text
-                ' matched none of the four tests and no key was written.
-                MsgBox("Konfigurace byla úspěšně uložena.", MsgBoxStyle.Information, Nothing)
+                ' Shown when both checks pass and ComboBox1.Text matched one of the four tests.
+                ' If it matched none, no key was written and this message is not shown.
+                If ComboBox1.Text = "Test 1" Or ComboBox1.Text = "Test 2" Or ComboBox1.Text = "Test 3" Or ComboBox1.Text = "Test 4" Then
+                    MsgBox("Konfigurace byla úspěšně uložena.", MsgBoxStyle.Information, Nothing)
+                End If
             Else
                 ' Reached only after the time limit has been accepted. Since the time check runs
                 ' first, a form with a bad time and empty boxes reports only the time.
