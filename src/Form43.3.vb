@@ -333,8 +333,10 @@ Partial Public Class Form43
 
                 ' This runs after the four test blocks, whichever one matched. The ComboBox1
                 ' comparisons need the exact text "Test 1" to "Test 4". If it holds anything else,
-                ' no block runs, no key is written, and this message still appears.
-                MsgBox("Konfigurace byla úspěšně uložena.", MsgBoxStyle.Information)
+                ' no block runs, no key is written, and this message is not shown.
+                If ComboBox1.Text = "Test 1" Or ComboBox1.Text = "Test 2" Or ComboBox1.Text = "Test 3" Or ComboBox1.Text = "Test 4" Then
+                    MsgBox("Konfigurace byla úspěšně uložena.", MsgBoxStyle.Information)
+                End If
             Else
                 ' Shown when the time limit is in range but at least one letter field is empty.
                 ' Nothing has been written at this point.
