@@ -29,7 +29,7 @@ Partial Public Class Form47
                     ' The four tests share one layout and differ only in the key prefix, test-p1
                     ' to test-p4. Each save writes 66 values: entries 1 to 64, then the Q and C
                     ' keys. If the combo text matches none of the four exact strings, nothing is
-                    ' written, but the success message is still shown.
+                    ' written and no success message is shown.
                     If ComboBox1.Text = "Test 1" Then
                         ' SaveSetting writes under the current Windows user's VB and VBA Program
                         ' Settings registry key. The product name is the application and
@@ -331,9 +331,11 @@ Partial Public Class Form47
                         SaveSetting(Application.ProductName, Form1.Label1.Text, "test-p4-Q", "ne")
                         SaveSetting(Application.ProductName, Form1.Label1.Text, "test-p4-C", TextBox65.Text)
                     End If
-                    ' This is shown after the four blocks whatever the combo text is, including
-                    ' when no block matched and nothing was saved.
-                    MsgBox("Konfigurace byla úspěšně uložena.", MsgBoxStyle.Information)
+                    ' This is shown after the four blocks only when the combo text matched one of
+                    ' them and that test was saved.
+                    If ComboBox1.Text = "Test 1" Or ComboBox1.Text = "Test 2" Or ComboBox1.Text = "Test 3" Or ComboBox1.Text = "Test 4" Then
+                        MsgBox("Konfigurace byla úspěšně uložena.", MsgBoxStyle.Information)
+                    End If
                 Else
                     ' Reached when the time is in range but at least one of the 64 entry boxes is
                     ' exactly empty. Nothing is written in that case.
