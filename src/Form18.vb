@@ -2158,8 +2158,8 @@ Public Class Form18
                 Else
                     ' A pause stops Timer2, Timer3 and Timer5. A resume restarts only Timer1 and
                     ' Timer4, so the word on screen stays put until the first correct entry. That
-                    ' entry restarts the rest here. Timer5 now runs as well, so from this point
-                    ' Label3 follows Label4 instead of being advanced by Timer3 alone.
+                    ' entry restarts the rest here but Timer5, so Label3 is still advanced by
+                    ' Timer3 alone.
                     Label7.Text = Label7.Text + 1
                     TextBox1.Text = ""
                     Timer2.Enabled = True
@@ -2167,7 +2167,7 @@ Public Class Form18
                     Timer2.Enabled = True
                     Timer3.Enabled = True
                     Timer4.Enabled = True
-                    Timer5.Enabled = True
+                    Timer5.Enabled = False
                 End If
             End If
 

@@ -2656,8 +2656,8 @@ Public Class Form2
 
                 ' Label9 stays "0" until the first resume from a pause. Resuming restarts only
                 ' Timer1 and Timer4, so Timer2 and Timer3 are still off and the held word stays on
-                ' screen. The else branch switches every timer back on once that word is typed,
-                ' including Timer5, which from then on copies Label4 into Label3 alongside Timer3.
+                ' screen. The else branch switches every timer but Timer5 back on once that word is
+                ' typed, so Label3 keeps following Timer3.
                 If Label9.Text = "0" Then
 
                     ' Label7 holds the score as text. "+ 1" is late-bound numeric addition: "7" +
@@ -2684,7 +2684,7 @@ Public Class Form2
                     Timer2.Enabled = True
                     Timer3.Enabled = True
                     Timer4.Enabled = True
-                    Timer5.Enabled = True
+                    Timer5.Enabled = False
 
 
                 End If

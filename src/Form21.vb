@@ -61,8 +61,7 @@ Public Class Form21
             End If
 
             ' Stops all five timers so that no later tick can change the phrase, the counter or
-            ' the score once time is up. Timer5 is included because the resume path in Timer4_Tick
-            ' can switch it back on.
+            ' the score once time is up.
             Timer1.Enabled = False
             Timer2.Enabled = False
             Timer3.Enabled = False
@@ -2669,10 +2668,8 @@ Public Class Form21
                     Timer2.Enabled = True
                 Else
                     ' After a resume, Timer2, Timer3 and Timer5 are still off from the pause, so
-                    ' Label3 is frozen and no new phrase would be picked. This branch turns them
-                    ' all on again. Timer5 then copies Label4 into Label3 on each of its ticks,
-                    ' overwriting Timer3's increments, so from here on the next phrase follows
-                    ' Label4's count. Timer5 stays on until time runs out.
+                    ' Label3 is frozen and no new phrase would be picked. This branch turns Timer2
+                    ' and Timer3 on again; Timer5 stays off, so Label3 keeps Timer3's increments.
                     Label7.Text = Label7.Text + 1
                     TextBox1.Text = ""
                     Timer2.Enabled = True
@@ -2680,7 +2677,7 @@ Public Class Form21
                     Timer2.Enabled = True
                     Timer3.Enabled = True
                     Timer4.Enabled = True
-                    Timer5.Enabled = True
+                    Timer5.Enabled = False
                 End If
             End If
         End If
@@ -2740,8 +2737,8 @@ Public Class Form21
     ''' <summary>
     ''' Pause and resume. Pausing stops all five timers, so the remaining time, the bar and the
     ''' phrase all freeze. Resuming restarts only Timer1 and Timer4, and the phrase shown stays the
-    ''' same. Timer2, Timer3 and Timer5 stay off until Timer4_Tick's Else branch scores the next
-    ''' answer.
+    ''' same. Timer2 and Timer3 stay off until Timer4_Tick's Else branch scores the next answer;
+    ''' Timer5 stays off.
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
 

@@ -466,8 +466,8 @@ Public Class Form39
 
                 Else
                     ' Resuming restarts only Timer1 and Timer4, so the letter cycle is restarted
-                    ' here on the first correct letter. Timer5 is restarted as well, and from then
-                    ' on it copies Label4 into Label3 on every tick.
+                    ' here on the first correct letter. Timer5 stays off, so Timer3 alone keeps
+                    ' cycling Label3.
                     Label7.Text = Label7.Text + 1
                     TextBox1.Text = ""
                     Timer2.Enabled = True
@@ -475,7 +475,7 @@ Public Class Form39
                     Timer2.Enabled = True
                     Timer3.Enabled = True
                     Timer4.Enabled = True
-                    Timer5.Enabled = True
+                    Timer5.Enabled = False
 
                 End If
             End If
@@ -535,8 +535,8 @@ Public Class Form39
 
         If CheckBox1.Checked = False Then
 
-            ' Only the countdown and the input check restart. Timer2, Timer3 and Timer5 stay off
-            ' until Timer4 sees the next correct letter.
+            ' Only the countdown and the input check restart. Timer2 and Timer3 stay off until
+            ' Timer4 sees the next correct letter.
             Timer4.Enabled = True
             Timer1.Enabled = True
             Label9.Text = "1"

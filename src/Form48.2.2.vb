@@ -89,7 +89,7 @@ Partial Public Class Form48
             ElseIf Label9.Text <> "0" Then
                 Timer1.Enabled = True
                 Timer3.Enabled = True
-                Timer5.Enabled = True
+                Timer5.Enabled = False
             End If
         End If
     End Sub

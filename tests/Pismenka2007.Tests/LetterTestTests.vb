@@ -34,7 +34,7 @@ Public Class LetterTestTests
 
     ''' <summary>
     ''' From the tile: Ctrl+P before the start does nothing; the letters asked over the whole table (stepping Label3 by Timer3, drawing by Timer2), a typed
-    ''' letter scores, the time runs out into the result dialog, whose Zavřít hands the score to the tile. Then twice
+    ''' letter typed after a pause scores (Timer5 stays off), the time runs out into the result dialog, whose Zavřít hands the score to the tile. Then twice
     ''' from the menu, stopped early through the stop dialog: Storno resumes, OK ends and records only with "preruseni".
     ''' </summary>
     Private Shared Sub Play(ByVal tile As Object, ByVal menu As ToolStripMenuItem, ByVal best As TextBox, ByVal history As TextBox,
@@ -52,8 +52,10 @@ Public Class LetterTestTests
         Next
         Assert.Matches(letters, asked)
         Assert.Equal(count, asked.Length)
+        Part(t, "PauzaToolStripMenuItem").PerformClick() : Part(t, "PauzaToolStripMenuItem").PerformClick()
         TypeLetter(t)
         Assert.Equal("1", Part(t, "Label7").Text)
+        Assert.False(Part(t, "Timer5").Enabled)
         For i = 1 To 60 : Tick(Part(t, "Timer1")) : Next
         Dim r As Dialog2 = Part(Forms, result)
         Assert.True(r.Visible)

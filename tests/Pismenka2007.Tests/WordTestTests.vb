@@ -8,16 +8,19 @@ Public Class WordTestTests
         Return LogInAgain(account)
     End Function
 
-    ' Opens the test from its tile, starts it, types the shown word, lets the time run out and closes the result.
+    ' Opens the test from its tile, starts it, pauses and resumes, types the shown word (after which the words
+    ' step with the clock again, Timer5 stays off), lets the time run out and closes the result.
     Private Shared Sub Play(ByVal tile As Button, ByVal test As Form, ByVal clock As Timer, ByVal pick As Timer, ByVal check As Timer,
                             ByVal result As Dialog2, ByVal best As TextBox, ByVal history As TextBox)
         Dim c = Function(name As String) test.Controls.Find(name, True)(0)
         tile.PerformClick()
         CType(c("Button1"), Button).PerformClick()
         Tick(pick)
+        CType(c("CheckBox1"), CheckBox).Checked = True : CType(c("CheckBox1"), CheckBox).Checked = False
         c("TextBox1").Text = c("Label5").Text
         Tick(check)
         Assert.Equal("1", c("Label7").Text)
+        Assert.False(CType(test.GetType().GetProperty("Timer5", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(test, Nothing), Timer).Enabled)
         c("Label1").Text = "1"
         Tick(clock)
         Assert.True(result.Visible)
