@@ -317,9 +317,11 @@ Partial Public Class Form47
                     SaveSetting(Application.ProductName, Form1.Label1.Text, "test-p4-Q", "ne")
                     SaveSetting(Application.ProductName, Form1.Label1.Text, "test-p4-C", TextBox65.Text)
                 End If
-                ' This message appears whenever both checks passed. That includes the case where
-                ' the combo box text matched none of the four names and nothing was written.
-                MsgBox("Konfigurace byla úspěšně uložena.", MsgBoxStyle.Information)
+                ' This message appears when both checks passed and the combo box text matched one
+                ' of the four names, so that test was written.
+                If ComboBox1.Text = "Test 1" Or ComboBox1.Text = "Test 2" Or ComboBox1.Text = "Test 3" Or ComboBox1.Text = "Test 4" Then
+                    MsgBox("Konfigurace byla úspěšně uložena.", MsgBoxStyle.Information)
+                End If
             Else
                 ' No key has been written when this message shows, because the fields are checked
                 ' before any branch runs.

@@ -82,9 +82,17 @@ Public Class UserTestTests
         main.Close()
     End Sub
 
+    ' With no test chosen in the tile nothing is saved, and no message says that it was.
     <Fact>
     Public Sub AConfigurationWithAnEmptyEntryOrATimeOutside1To84IsRefused()
         Dim main = Enter()
+        main.ComboBox2.SelectedIndex = -1
+        main.ComboBox1.SelectedIndex = -1
+        For Each config As Form In {Forms.Form43, Forms.Form47}
+            config.Show()
+            Assert.Equal(0, Save(config, "30"))
+            config.Close()
+        Next
         main.ComboBox2.Text = "Test 3"
         main.ComboBox1.Text = "Test 3"
         For Each config As Form In {Forms.Form43, Forms.Form47}
