@@ -13,7 +13,6 @@ Partial Public Class Form43
         ' stay written and nothing is rolled back, so a test can be left with some new keys and
         ' some old ones.
         On Error GoTo chyba
-        Dim ua, ub, uc As Integer
         ' With loose typing, the text is converted to a number for each comparison. Blank or
         ' non-numeric input therefore raises an error and goes to chyba, not to the Else branch.
         ' Both bounds are exclusive: 0 and 85 fail, 1 and 84 pass. A fractional value such as 84.5
