@@ -90,11 +90,6 @@ Public Class LetterTestTests
         Tick(Part(t, "Timer4"))
     End Sub
 
-    ''' <summary>A form or control by name (the designers declare them Friend, which late binding does not reach).</summary>
-    Private Shared Function Part(ByVal o As Object, ByVal name As String) As Object
-        Return o.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(o, Nothing)
-    End Function
-
     ''' <summary>One account for the class: the first test creates it, the others log in to it again.</summary>
     Private Shared Function Start() As Form1
         If GetSetting(ProductName, "pismena", "heslo", "") = "" Then Return LogIn("pismena")

@@ -64,4 +64,9 @@ Module Ui
         End Try
         Return count
     End Function
+
+    ''' <summary>A form or control by name (the designers declare them Friend, which late binding does not reach).</summary>
+    Function Part(ByVal o As Object, ByVal name As String) As Object
+        Return o.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(o, Nothing)
+    End Function
 End Module

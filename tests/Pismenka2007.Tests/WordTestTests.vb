@@ -20,7 +20,7 @@ Public Class WordTestTests
         c("TextBox1").Text = c("Label5").Text
         Tick(check)
         Assert.Equal("1", c("Label7").Text)
-        Assert.False(CType(test.GetType().GetProperty("Timer5", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(test, Nothing), Timer).Enabled)
+        Assert.False(Part(test, "Timer5").Enabled)
         c("Label1").Text = "1"
         Tick(clock)
         Assert.True(result.Visible)
