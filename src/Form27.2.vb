@@ -888,6 +888,8 @@ Public Class Form27
     ''' pauses. Keep this handler and CheckBox1_CheckedChanged in step.
     ''' </summary>
     Private Sub PauzaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauzaToolStripMenuItem.Click
+        ' CheckBox1 is disabled before the start, after the end and while the stop dialog is open.
+        If CheckBox1.Enabled = False Then Exit Sub
         If CheckBox1.Checked = True Then
             Timer1.Enabled = False
             Timer2.Enabled = False

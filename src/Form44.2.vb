@@ -241,6 +241,8 @@ Partial Public Class Form44
     End Sub
 
     Private Sub PauzaToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PauzaToolStripMenuItem.Click
+        ' CheckBox1 is disabled before the start, after the end and while the stop dialog is open.
+        If CheckBox1.Enabled = False Then Exit Sub
         Select Case CheckBox1.Checked
             Case True
                 Timer1.Enabled = False

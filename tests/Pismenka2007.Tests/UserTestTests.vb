@@ -29,6 +29,8 @@ Public Class UserTestTests
         Forms.Form43.Button1.PerformClick()
         main.Button6.PerformClick()
         Dim run = Forms.Form44
+        run.PauzaToolStripMenuItem.PerformClick() : run.PauzaToolStripMenuItem.PerformClick()
+        Assert.False(run.Timer1.Enabled)
         run.Button1.PerformClick()
         Tick(run.Timer2)
         run.TextBox1.Text = run.Label5.Text
@@ -60,6 +62,8 @@ Public Class UserTestTests
         Forms.Form47.Button1.PerformClick()
         main.Button9.PerformClick()
         Dim run = Forms.Form48
+        run.PauzaToolStripMenuItem.PerformClick() : run.PauzaToolStripMenuItem.PerformClick()
+        Assert.False(run.Timer1.Enabled)
         run.Button1.PerformClick()
         Tick(run.Timer2)
         run.TextBox1.Text = run.Label5.Text
